@@ -298,6 +298,13 @@ Module GLOBALS
     ''' Logging starts stopped with no file name. Reads start allowed and writes blocked.
     ''' </summary>
     Public Sub Init()
+        ResetLogging()
+        MyCommsStatus.WritePending = False
+        MyCommsStatus.CanIWrite = False
+        MyCommsStatus.CanIRead = True
+    End Sub
+
+    Public Sub ResetLogging()
         QMALogging.DelayedStart = False
         QMALogging.DelayedStop = False
         QMALogging.LoggingCounter = 0
@@ -305,9 +312,6 @@ Module GLOBALS
         QMALogging.LoggingStartTriggered = False
         QMALogging.LogFileName = ""
         QMALogging.LoggingStarted = False
-        MyCommsStatus.WritePending = False
-        MyCommsStatus.CanIWrite = False
-        MyCommsStatus.CanIRead = True
     End Sub
 
 
@@ -503,6 +507,31 @@ Module GLOBALS
         CellPressure = 8
         ExtLinePressure = 9
         PRESSURE = 10
+        ' The names the main window decodes set points by, each with the code it decodes: raw
+        ' (Sam, Stb, DS), tenths (BPC, CA, PC), signed tenths (DC, RV) and pressures (CPr, CVr).
+        Sam = 0
+        Stb = 1
+        DS = 2
+        BPC = 3
+        CA = 4
+        DC = 5
+        RV = 6
+        PC = 7
+        CPr = 8
+        CVr = 9
+        ' The names the Parameters window encodes set points by, in the same scalings: raw
+        ' (AL1Param to AL3Param, OP1PARAM, OP2PARAM) and tenths (the rest).
+        AL1Param = 0
+        AL2Param = 1
+        AL3Param = 2
+        OP1PARAM = 0
+        OP2PARAM = 1
+        OP1ZERO = 3
+        OP1SPAN = 4
+        OP2ZERO = 7
+        OP2SPAN = 3
+        RelativeHumidity = 5
+        Temperature = 6
     End Enum
 
     Public Enum DpCalc

@@ -302,6 +302,13 @@ Partial Public Class frmPARAMETERS
         ' The write is not done here. The flag and the timer defer it until the comms side allows
         ' a write. Disabling Apply stops a second request from being queued meanwhile.
         btnAPPLY.Enabled = False   'Set apply button to disabled because we are writing changes now.
+        SendPendingWrites()
+    End Sub
+
+    ''' <summary>
+    ''' Queues WriteValues: tmrCHECKBUSY runs it once the polling loop allows a write.
+    ''' </summary>
+    Public Sub SendPendingWrites()
         'Start the busy indicators and set 'WritePending' to true...
         Spinner(True)
         SetCursor(Me, Cursors.AppStarting)

@@ -27,6 +27,54 @@ Partial Public Class frmPARAMETERS
     ' data is still being retrieved.
     ' ****************************************************************
 
+    Const CR As String = vbCr
+
 #End Region ' GLOBAL DECLARATIONS
+
+    Public Sub Spinner(OnOrOff As Boolean)
+        If OnOrOff = True Then
+            picSPINNER.Visible = True : lblAPPLYCHANGES.Visible = True
+        Else
+            picSPINNER.Visible = False : lblAPPLYCHANGES.Visible = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The range an alarm set point, output zero/span or pressure may take, as {min, max, default},
+    ''' in TempUnit and PressureUnit. The ranges are held in °C and barg.
+    ''' </summary>
+    Friend Function GetMinMax(ByVal Param As Parameter, ByVal TempUnit As TUnit, ByVal PressureUnit As PressUnit) As Double()
+        Dim Range() As Double
+        Select Case Param
+            Case Parameter.ppmV : Range = {0, 3000, 100}
+            Case Parameter.ppmW : Range = {0, 3000, 100}
+            Case Parameter.mgm3 : Range = {0, 2000, 100}
+            Case Parameter.PA : Range = {0, 300, 10}
+            Case Parameter.Lbmmscf : Range = {0, 150, 5}
+            Case Parameter.Dewpoint : Range = {-100, 20, -40}
+            Case Parameter.OvenTemp : Range = {0, 100, 60}
+            Case Parameter.FlowRate : Range = {0, 200, 100}
+            Case Parameter.CellPressure : Range = {0, 10, 1}
+            Case Parameter.ExtLinePressure, Parameter.PRESSURE : Range = {0, 100, 1}
+            Case Else : Range = {0, 0, 0}
+        End Select
+        If TempUnit = TUnit.degF And (Param = Parameter.Dewpoint Or Param = Parameter.OvenTemp) Then
+            For i As Integer = 0 To 2
+                Range(i) = Range(i) * 9 / 5 + 32
+            Next
+        End If
+        If PressureUnit <> PressUnit.barg And (Param = Parameter.CellPressure Or Param = Parameter.ExtLinePressure Or Param = Parameter.PRESSURE) Then
+            For i As Integer = 0 To 2
+                Select Case PressureUnit
+                    Case PressUnit.bara : Range(i) += 1.01325
+                    Case PressUnit.psig : Range(i) *= 14.5038
+                    Case PressUnit.psia : Range(i) = (Range(i) + 1.01325) * 14.5038
+                    Case PressUnit.MPa : Range(i) /= 10
+                    Case PressUnit.mmHg : Range(i) = (Range(i) + 1.01325) * 750.062
+                End Select
+            Next
+        End If
+        Return Range
+    End Function
 
 End Class
