@@ -374,7 +374,7 @@ Partial Public Class frmMAIN
 
     ''' <summary>
     ''' Each tick advances modBUSTCPCounter one step through a fixed cycle. Case 1 requests
-    ''' registers from 1 (110 of them), case 5 from 186 (58), and case 9 from 111 (11). Cases 4, 8
+    ''' registers from 1 (110 of them), case 5 from 186 (59), and case 9 from 111 (12). Cases 4, 8
     ''' and 12 handle the replies. The empty counts in between give each reply three ticks to
     ''' arrive.
     ''' </summary>
@@ -443,7 +443,7 @@ Partial Public Class frmMAIN
                     End If
                 End If
             Case 5 ' read the main block of registers
-                WriteCmdResponse = TCPmodBUS.ReadRegisters(TCPmodBUS.Slave, 186, 58)
+                WriteCmdResponse = TCPmodBUS.ReadRegisters(TCPmodBUS.Slave, 186, 59)
                 If WriteCmdResponse = classmodBUSTCP.CommsResponse.BUSY Then
                     ' Do nothing
                 ElseIf WriteCmdResponse = classmodBUSTCP.CommsResponse.ERR Then
@@ -468,7 +468,7 @@ Partial Public Class frmMAIN
                     ProcessModBUSMainBlock(TCPmodBUS.Registers)
                 End If
             Case 9
-                RecalCmdResponse = TCPmodBUS.ReadRegisters(TCPmodBUS.Slave, 111, 11)
+                RecalCmdResponse = TCPmodBUS.ReadRegisters(TCPmodBUS.Slave, 111, 12)
                 If RecalCmdResponse = classmodBUSTCP.CommsResponse.BUSY Then
                     ' do nothing !!! Until next tmrTCP tick.
                 ElseIf RecalCmdResponse = classmodBUSTCP.CommsResponse.ERR Then

@@ -209,7 +209,7 @@ Partial Public Class frmPARAMETERS
 
     End Sub
 
-    Private Sub comboTEMPUNIT_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub comboTEMPUNIT_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comboTEMPUNIT.SelectedIndexChanged
         Changed(comboTEMPUNIT, lblTEMPUNIT, False)
     End Sub
 
@@ -222,7 +222,7 @@ Partial Public Class frmPARAMETERS
         btnAPPLY.Enabled = True
     End Sub
 
-    Private Sub txtEXTPRESSMAX_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtEXTPRESSMAX_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtEXTPRESSMAX.TextChanged
         'Validate external sensor max
         Changed(txtEXTPRESSMAX, lblEXTPRESSUREMAX, False)
     End Sub
@@ -231,12 +231,12 @@ Partial Public Class frmPARAMETERS
 
     End Sub
 
-    Private Sub txtFIXEDPRESSURE_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFIXEDPRESSURE_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFIXEDPRESSURE.TextChanged
         'Validate the fixed pressure
         Changed(txtFIXEDPRESSURE, lblFIXEDPRESSURE, False)
     End Sub
 
-    Private Sub txtEXTPRESSMIN_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtEXTPRESSMIN_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtEXTPRESSMIN.TextChanged
         'Validate ext sensor min
         Changed(txtEXTPRESSMIN, lblEXTPRESSUREMIN, False)
     End Sub
@@ -253,11 +253,11 @@ Partial Public Class frmPARAMETERS
 
     End Sub
 
-    Private Sub txtUSERGAS1CORR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtUSERGAS1CORR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtUSERGAS1CORR.TextChanged
 
     End Sub
 
-    Private Sub txtUSERGAS2CORR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtUSERGAS2CORR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtUSERGAS2CORR.TextChanged
 
     End Sub
 
@@ -316,7 +316,7 @@ Partial Public Class frmPARAMETERS
         tmrCHECKBUSY.Start()
     End Sub
 
-    Private Sub btnAPPLY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAPPLY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAPPLY.Click
         'Write values to QMA
         ApplyChanges()
     End Sub
@@ -332,7 +332,7 @@ Partial Public Class frmPARAMETERS
     ''' <summary>
     ''' Polls on each tick until a write is allowed.
     ''' </summary>
-    Private Sub tmrCHECKBUSY_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tmrCHECKBUSY_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrCHECKBUSY.Tick
         Dim HasError As Boolean = False    'Set this to true if an error is detected.
         If MyCommsStatus.CanIWrite Then
             ' The timer is stopped before the write and the message box. A modal box keeps
@@ -373,15 +373,15 @@ Partial Public Class frmPARAMETERS
 
     End Sub
 
-    Private Sub comboPRESSUREUNIT_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub comboPRESSUREUNIT_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comboPRESSUREUNIT.SelectedIndexChanged
         Changed(comboPRESSUREUNIT, lblPRESSUREUNIT, False)
     End Sub
 
-    Private Sub txtUSERGAS3CORR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtUSERGAS3CORR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtUSERGAS3CORR.TextChanged
 
     End Sub
 
-    Private Sub txtUSERGAS1MOLWEIGHT_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtUSERGAS1MOLWEIGHT_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtUSERGAS1MOLWEIGHT.TextChanged
 
     End Sub
 
@@ -397,7 +397,7 @@ Partial Public Class frmPARAMETERS
     ''' The month index is month minus 1, so the month list must run in calendar order from index 0.
     ''' The year is held as an offset from 2000.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         'Set the date and time on PC as default
         adjDAY.Value = Now.Day
         comboMONTH.SelectedIndex = Now.Month - 1
@@ -418,23 +418,23 @@ Partial Public Class frmPARAMETERS
 
     End Sub
 
-    Private Sub adjDAY_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub adjDAY_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles adjDAY.ValueChanged
         Changed(adjDAY, lblDAY, False)
     End Sub
 
-    Private Sub comboMONTH_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub comboMONTH_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comboMONTH.SelectedIndexChanged
         Changed(comboMONTH, lblMONTH, False)
     End Sub
 
-    Private Sub adjYEAR_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub adjYEAR_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles adjYEAR.ValueChanged
         Changed(adjYEAR, lblYEAR, False)
     End Sub
 
-    Private Sub adjHOURS_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub adjHOURS_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles adjHOURS.ValueChanged
         Changed(adjHOURS, lblHOUR, False)
     End Sub
 
-    Private Sub adjMINS_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub adjMINS_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles adjMINS.ValueChanged
         Changed(adjMINS, lblMINS, False)
     End Sub
 
@@ -442,13 +442,13 @@ Partial Public Class frmPARAMETERS
 
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMONITOR.Click
         'Start monitor
         frmMONITOR.Show()
         frmMONITOR.BringToFront()
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCALIBRATION.Click
         'Start calibration
         If CalFormShowing Then
             frmCALIBRATION.BringToFront()
@@ -474,16 +474,16 @@ Partial Public Class frmPARAMETERS
 
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSETDEFAULTS.Click
         'Show set defaults form
         frmPASSWORD.ShowMe(btnSETDEFAULTS)
     End Sub
 
-    Private Sub comboDPCALC_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub comboDPCALC_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comboDPCALC.SelectedIndexChanged
         Changed(comboDPCALC, lblDPCALCMETHOD, False)
     End Sub
 
-    Private Sub comboGASTYPE_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub comboGASTYPE_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comboGASTYPE.SelectedIndexChanged
 
         Changed(comboGASTYPE, lblGASTYPE, False)
 

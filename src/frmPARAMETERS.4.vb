@@ -81,51 +81,51 @@ Partial Public Class frmPARAMETERS
 
     End Sub
 
-    Private Sub comboDPPRESSURESOURCE_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub comboDPPRESSURESOURCE_SelectedIndexChanged(sender As Object, e As EventArgs) Handles comboDPPRESSURESOURCE.SelectedIndexChanged
         Changed(comboDPPRESSURESOURCE, lblDPCALCPRSOURCE)
     End Sub
 
-    Private Sub txtUSERGAS2MOLWEIGHT_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtUSERGAS2MOLWEIGHT_TextChanged(sender As Object, e As EventArgs) Handles txtUSERGAS2MOLWEIGHT.TextChanged
 
     End Sub
 
-    Private Sub txtUSERGAS3MOLWEIGHT_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtUSERGAS3MOLWEIGHT_TextChanged(sender As Object, e As EventArgs) Handles txtUSERGAS3MOLWEIGHT.TextChanged
 
     End Sub
 
-    Private Sub comboOP1PARAM_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub comboOP1PARAM_SelectedIndexChanged(sender As Object, e As EventArgs) Handles comboOP1PARAM.SelectedIndexChanged
         Changed(comboOP1PARAM, lblOP1PARAM)
     End Sub
 
-    Private Sub comboOP1TYPE_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub comboOP1TYPE_SelectedIndexChanged(sender As Object, e As EventArgs) Handles comboOP1TYPE.SelectedIndexChanged
         Changed(comboOP1TYPE, lblOP1TYPE)
     End Sub
 
-    Private Sub txtOP1ZERO_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtOP1ZERO_TextChanged(sender As Object, e As EventArgs) Handles txtOP1ZERO.TextChanged
         Changed(txtOP1ZERO, lblOP1ZERO)
     End Sub
 
-    Private Sub txtOP1SPAN_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtOP1SPAN_TextChanged(sender As Object, e As EventArgs) Handles txtOP1SPAN.TextChanged
         Changed(txtOP1SPAN, lblOP1SPAN)
     End Sub
 
-    Private Sub comboOP2PARAM_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub comboOP2PARAM_SelectedIndexChanged(sender As Object, e As EventArgs) Handles comboOP2PARAM.SelectedIndexChanged
         Changed(comboOP2PARAM, lblOP2PARAM)
     End Sub
 
-    Private Sub comboOP2TYPE_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub comboOP2TYPE_SelectedIndexChanged(sender As Object, e As EventArgs) Handles comboOP2TYPE.SelectedIndexChanged
         Changed(comboOP2TYPE, lblOP2TYPE)
     End Sub
 
-    Private Sub txtOP2ZERO_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtOP2ZERO_TextChanged(sender As Object, e As EventArgs) Handles txtOP2ZERO.TextChanged
         Changed(txtOP2ZERO, lblOP2ZERO)
     End Sub
 
-    Private Sub txtOP2SPAN_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtOP2SPAN_TextChanged(sender As Object, e As EventArgs) Handles txtOP2SPAN.TextChanged
         Changed(txtOP2SPAN, lblOP2SPAN)
     End Sub
 
-    Private Sub Label41_Click(sender As Object, e As EventArgs)
+    Private Sub Label41_Click(sender As Object, e As EventArgs) Handles Label41.Click
 
     End Sub
 
@@ -137,7 +137,7 @@ Partial Public Class frmPARAMETERS
         If mControl.ForeColor = Color.Red Then Return True Else Return False
     End Function
 
-    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles comboAL1PARAM.SelectedIndexChanged
 
         ' This compares the list index with the stored parameter number, so the combo items must
         ' stay in the same order as those numbers. Alarms is addressed by alarm number, 1 to 3 for
@@ -154,7 +154,7 @@ Partial Public Class frmPARAMETERS
 
     End Sub
 
-    Private Sub comboAL2PARAM_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub comboAL2PARAM_SelectedIndexChanged(sender As Object, e As EventArgs) Handles comboAL2PARAM.SelectedIndexChanged
 
         If comboAL2PARAM.SelectedIndex <> QMAVariables.Alarms(2).intAlarmParam Then
             comboAL2PARAM.ForeColor = Color.Red
@@ -168,7 +168,7 @@ Partial Public Class frmPARAMETERS
 
     End Sub
 
-    Private Sub comboAL3PARAM_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub comboAL3PARAM_SelectedIndexChanged(sender As Object, e As EventArgs) Handles comboAL3PARAM.SelectedIndexChanged
 
         If comboAL3PARAM.SelectedIndex <> QMAVariables.Alarms(3).intAlarmParam Then
             comboAL3PARAM.ForeColor = Color.Red
@@ -182,7 +182,7 @@ Partial Public Class frmPARAMETERS
 
     End Sub
 
-    Private Sub chkAL1LATCH_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkAL1LATCH_CheckedChanged(sender As Object, e As EventArgs) Handles chkAL1LATCH.CheckedChanged
 
         If chkAL1LATCH.Checked <> QMAVariables.Alarms(1).AlarmLatched Then
             chkAL1LATCH.ForeColor = Color.Red
@@ -195,7 +195,7 @@ Partial Public Class frmPARAMETERS
 
     End Sub
 
-    Private Sub chkAL2LATCH_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkAL2LATCH_CheckedChanged(sender As Object, e As EventArgs) Handles chkAL2LATCH.CheckedChanged
 
         If chkAL2LATCH.Checked <> QMAVariables.Alarms(2).AlarmLatched Then
             chkAL2LATCH.ForeColor = Color.Red
@@ -208,7 +208,7 @@ Partial Public Class frmPARAMETERS
 
     End Sub
 
-    Private Sub chkAL3LATCH_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkAL3LATCH_CheckedChanged(sender As Object, e As EventArgs) Handles chkAL3LATCH.CheckedChanged
 
         If chkAL3LATCH.Checked <> QMAVariables.Alarms(3).AlarmLatched Then
             chkAL3LATCH.ForeColor = Color.Red
@@ -225,7 +225,7 @@ Partial Public Class frmPARAMETERS
     ''' Alarm 4 has a latch flag but no parameter or set points on this form. Its record also holds
     ''' the fault mask read by the menu items.
     ''' </summary>
-    Private Sub chkAL4LATCH_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkAL4LATCH_CheckedChanged(sender As Object, e As EventArgs) Handles chkAL4LATCH.CheckedChanged
 
         If chkAL4LATCH.Checked <> QMAVariables.Alarms(4).AlarmLatched Then
             chkAL4LATCH.ForeColor = Color.Red
@@ -238,35 +238,35 @@ Partial Public Class frmPARAMETERS
 
     End Sub
 
-    Private Sub txtAL1LOSP_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtAL1LOSP_TextChanged(sender As Object, e As EventArgs) Handles txtAL1LOSP.TextChanged
         Changed(txtAL1LOSP, lblAL1LOSP)
     End Sub
 
-    Private Sub txtAL1HISP_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtAL1HISP_TextChanged(sender As Object, e As EventArgs) Handles txtAL1HISP.TextChanged
         Changed(txtAL1HISP, lblAL1HISP)
     End Sub
 
-    Private Sub txtAL2LOSP_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtAL2LOSP_TextChanged(sender As Object, e As EventArgs) Handles txtAL2LOSP.TextChanged
         Changed(txtAL2LOSP, lblAL2LOSP)
     End Sub
 
 
-    Private Sub txtAL2HISP_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtAL2HISP_TextChanged(sender As Object, e As EventArgs) Handles txtAL2HISP.TextChanged
         Changed(txtAL2HISP, lblAL2HISP)
     End Sub
 
 
-    Private Sub txtAL3LOSP_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtAL3LOSP_TextChanged(sender As Object, e As EventArgs) Handles txtAL3LOSP.TextChanged
         Changed(txtAL3LOSP, lblAL3LOSP)
     End Sub
 
 
-    Private Sub txtAL3HISP_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtAL3HISP_TextChanged(sender As Object, e As EventArgs) Handles txtAL3HISP.TextChanged
         Changed(txtAL3HISP, lblAL3HISP)
     End Sub
 
 
-    Private Sub mnuOVENTEMP_Click(sender As Object, e As EventArgs)
+    Private Sub mnuOVENTEMP_Click(sender As Object, e As EventArgs) Handles mnuOVENTEMP.Click
 
         ' Bit n of the alarm 4 fault mask is the baseline for one menu item, from bit 0 here up to
         ' bit 14 for the moisture generator. For example, a mask of 5 (binary 101) means only the
@@ -302,11 +302,11 @@ Partial Public Class frmPARAMETERS
         Return tCancel
     End Function
 
-    Private Sub mnuFAULTSUSER_Click(sender As Object, e As EventArgs)
+    Private Sub mnuFAULTSUSER_Click(sender As Object, e As EventArgs) Handles mnuFAULTSUSER.Click
 
     End Sub
 
-    Private Sub mnuENCTEMP_Click(sender As Object, e As EventArgs)
+    Private Sub mnuENCTEMP_Click(sender As Object, e As EventArgs) Handles mnuENCTEMP.Click
 
         If ParamFormLoaded = False Then Exit Sub
         If mnuENCTEMP.Checked <> BitTest(QMAVariables.Alarms(4).FaultMask, 1) Then
@@ -318,7 +318,7 @@ Partial Public Class frmPARAMETERS
 
     End Sub
 
-    Private Sub mnuMFC_Click(sender As Object, e As EventArgs)
+    Private Sub mnuMFC_Click(sender As Object, e As EventArgs) Handles mnuMFC.Click
 
         If ParamFormLoaded = False Then Exit Sub
         If mnuMFC.Checked <> BitTest(QMAVariables.Alarms(4).FaultMask, 2) Then
@@ -330,7 +330,7 @@ Partial Public Class frmPARAMETERS
         CheckAnyMenuItemsAreRed()
     End Sub
 
-    Private Sub mnuCELLPRESS_Click(sender As Object, e As EventArgs)
+    Private Sub mnuCELLPRESS_Click(sender As Object, e As EventArgs) Handles mnuCELLPRESS.Click
 
         If ParamFormLoaded = False Then Exit Sub
         If mnuCELLPRESS.Checked <> BitTest(QMAVariables.Alarms(4).FaultMask, 3) Then
@@ -342,7 +342,7 @@ Partial Public Class frmPARAMETERS
         CheckAnyMenuItemsAreRed()
     End Sub
 
-    Private Sub mnuEXTPRESS_Click(sender As Object, e As EventArgs)
+    Private Sub mnuEXTPRESS_Click(sender As Object, e As EventArgs) Handles mnuEXTPRESS.Click
 
         If ParamFormLoaded = False Then Exit Sub
         If mnuEXTPRESS.Checked <> BitTest(QMAVariables.Alarms(4).FaultMask, 4) Then
@@ -354,7 +354,7 @@ Partial Public Class frmPARAMETERS
         CheckAnyMenuItemsAreRed()
     End Sub
 
-    Private Sub mnuDRIFT_Click(sender As Object, e As EventArgs)
+    Private Sub mnuDRIFT_Click(sender As Object, e As EventArgs) Handles mnuDRIFT.Click
 
         If ParamFormLoaded = False Then Exit Sub
         If mnuDRIFT.Checked <> BitTest(QMAVariables.Alarms(4).FaultMask, 5) Then
@@ -365,7 +365,7 @@ Partial Public Class frmPARAMETERS
         CheckAnyMenuItemsAreRed()
     End Sub
 
-    Private Sub mnuBEATF_Click(sender As Object, e As EventArgs)
+    Private Sub mnuBEATF_Click(sender As Object, e As EventArgs) Handles mnuBEATF.Click
 
         If ParamFormLoaded = False Then Exit Sub
         If mnuBEATF.Checked <> BitTest(QMAVariables.Alarms(4).FaultMask, 6) Then
@@ -377,7 +377,7 @@ Partial Public Class frmPARAMETERS
         CheckAnyMenuItemsAreRed()
     End Sub
 
-    Private Sub mnuPPMV_Click(sender As Object, e As EventArgs)
+    Private Sub mnuPPMV_Click(sender As Object, e As EventArgs) Handles mnuPPMV.Click
 
         If ParamFormLoaded = False Then Exit Sub
         If mnuPPMV.Checked <> BitTest(QMAVariables.Alarms(4).FaultMask, 7) Then
@@ -388,7 +388,7 @@ Partial Public Class frmPARAMETERS
         CheckAnyMenuItemsAreRed()
     End Sub
 
-    Private Sub mnuOVENTEMPSENSOR_Click(sender As Object, e As EventArgs)
+    Private Sub mnuOVENTEMPSENSOR_Click(sender As Object, e As EventArgs) Handles mnuOVENTEMPSENSOR.Click
 
         If ParamFormLoaded = False Then Exit Sub
         If mnuOVENTEMPSENSOR.Checked <> BitTest(QMAVariables.Alarms(4).FaultMask, 8) Then
@@ -399,7 +399,7 @@ Partial Public Class frmPARAMETERS
         CheckAnyMenuItemsAreRed()
     End Sub
 
-    Private Sub mnuOP1_Click(sender As Object, e As EventArgs)
+    Private Sub mnuOP1_Click(sender As Object, e As EventArgs) Handles mnuOP1.Click
 
         If ParamFormLoaded = False Then Exit Sub
         If mnuOP1.Checked <> BitTest(QMAVariables.Alarms(4).FaultMask, 9) Then
@@ -410,7 +410,7 @@ Partial Public Class frmPARAMETERS
         CheckAnyMenuItemsAreRed()
     End Sub
 
-    Private Sub mnuOP2_Click(sender As Object, e As EventArgs)
+    Private Sub mnuOP2_Click(sender As Object, e As EventArgs) Handles mnuOP2.Click
 
         If ParamFormLoaded = False Then Exit Sub
         If mnuOP2.Checked <> BitTest(QMAVariables.Alarms(4).FaultMask, 10) Then
@@ -421,7 +421,7 @@ Partial Public Class frmPARAMETERS
         CheckAnyMenuItemsAreRed()
     End Sub
 
-    Private Sub mnuOSCPCB_Click(sender As Object, e As EventArgs)
+    Private Sub mnuOSCPCB_Click(sender As Object, e As EventArgs) Handles mnuOSCPCB.Click
 
         If ParamFormLoaded = False Then Exit Sub
         If mnuOSCPCB.Checked <> BitTest(QMAVariables.Alarms(4).FaultMask, 11) Then
@@ -432,7 +432,7 @@ Partial Public Class frmPARAMETERS
         CheckAnyMenuItemsAreRed()
     End Sub
 
-    Private Sub mnuETHERNET_Click(sender As Object, e As EventArgs)
+    Private Sub mnuETHERNET_Click(sender As Object, e As EventArgs) Handles mnuETHERNET.Click
 
         If ParamFormLoaded = False Then Exit Sub
         If mnuETHERNET.Checked <> BitTest(QMAVariables.Alarms(4).FaultMask, 12) Then
@@ -443,7 +443,7 @@ Partial Public Class frmPARAMETERS
         CheckAnyMenuItemsAreRed()
     End Sub
 
-    Private Sub mnuDESSICANT_Click(sender As Object, e As EventArgs)
+    Private Sub mnuDESSICANT_Click(sender As Object, e As EventArgs) Handles mnuDESSICANT.Click
 
         If ParamFormLoaded = False Then Exit Sub
         If mnuDESSICANT.Checked <> BitTest(QMAVariables.Alarms(4).FaultMask, 13) Then
@@ -454,7 +454,7 @@ Partial Public Class frmPARAMETERS
         CheckAnyMenuItemsAreRed()
     End Sub
 
-    Private Sub mnuMOISTGEN_Click(sender As Object, e As EventArgs)
+    Private Sub mnuMOISTGEN_Click(sender As Object, e As EventArgs) Handles mnuMOISTGEN.Click
 
         If ParamFormLoaded = False Then Exit Sub
         If mnuMOISTGEN.Checked <> BitTest(QMAVariables.Alarms(4).FaultMask, 14) Then
@@ -470,13 +470,13 @@ Partial Public Class frmPARAMETERS
     ''' When the sensor screen is already open it is brought forward without asking for the password
     ''' again.
     ''' </summary>
-    Private Sub btnSENSOR_Click(sender As Object, e As EventArgs)
+    Private Sub btnSENSOR_Click(sender As Object, e As EventArgs) Handles btnSENSOR.Click
         'open the Analog Input form
         If SensorFormShowing = True Then frmSENSORS.BringToFront() Else Call frmPASSWORD.ShowMe(btnSENSOR)
     End Sub
 
 
-    Private Sub btnCOPY_Click(sender As Object, e As EventArgs)
+    Private Sub btnCOPY_Click(sender As Object, e As EventArgs) Handles btnCOPY.Click
         Dim g As Graphics = Nothing
         Try
             Dim bmp As New Bitmap(Me.Width, Me.Height)
@@ -492,42 +492,42 @@ Partial Public Class frmPARAMETERS
         End Try
     End Sub
 
-    Private Sub btnmodBUS_Click(sender As Object, e As EventArgs)
+    Private Sub btnmodBUS_Click(sender As Object, e As EventArgs) Handles btnmodBUS.Click
         ' The button is disabled before the prompt so repeated clicks cannot open it twice. This
         ' handler never enables it again.
         btnmodBUS.Enabled = False
         frmPASSWORD.ShowMe(btnmodBUS)
     End Sub
 
-    Private Sub comboSMOOTH_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub comboSMOOTH_SelectedIndexChanged(sender As Object, e As EventArgs) Handles comboSMOOTH.SelectedIndexChanged
         Changed(comboSMOOTH, lblSMOOTHVALUE, True)
     End Sub
 
-    Private Sub txtUSERGAS1CORR_Validated(sender As Object, e As EventArgs)
+    Private Sub txtUSERGAS1CORR_Validated(sender As Object, e As EventArgs) Handles txtUSERGAS1CORR.Validated
         ' The limits are passed as text formatted with the current culture, so 0.1 becomes "0,1"
         ' where the decimal separator is a comma. Validated runs only after focus leaves and
         ' validation succeeds, so these boxes are checked on leaving rather than per keystroke.
         ValidateMe(txtUSERGAS1CORR, lblUSERGAS1CORR, 10.0.ToString, 0.1.ToString)
     End Sub
 
-    Private Sub txtUSERGAS2CORR_Validated(sender As Object, e As EventArgs)
+    Private Sub txtUSERGAS2CORR_Validated(sender As Object, e As EventArgs) Handles txtUSERGAS2CORR.Validated
         ValidateMe(txtUSERGAS2CORR, lblUSERGAS2CORR, 10.0.ToString, 0.1.ToString)
     End Sub
 
-    Private Sub txtUSERGAS3CORR_Validated(sender As Object, e As EventArgs)
+    Private Sub txtUSERGAS3CORR_Validated(sender As Object, e As EventArgs) Handles txtUSERGAS3CORR.Validated
         ValidateMe(txtUSERGAS3CORR, lblUSERGAS3CORR, 10.0.ToString, 0.1.ToString)
     End Sub
 
-    Private Sub txtUSERGAS1MOLWEIGHT_Validated(sender As Object, e As EventArgs)
+    Private Sub txtUSERGAS1MOLWEIGHT_Validated(sender As Object, e As EventArgs) Handles txtUSERGAS1MOLWEIGHT.Validated
         ' Molecular weight follows the same pattern, with limits 500.0 and 0.1.
         ValidateMe(txtUSERGAS1MOLWEIGHT, lblUSERGAS1MOLWEIGHT, 500.0.ToString, 0.1.ToString)
     End Sub
 
-    Private Sub txtUSERGAS2MOLWEIGHT_Validated(sender As Object, e As EventArgs)
+    Private Sub txtUSERGAS2MOLWEIGHT_Validated(sender As Object, e As EventArgs) Handles txtUSERGAS2MOLWEIGHT.Validated
         ValidateMe(txtUSERGAS2MOLWEIGHT, lblUSERGAS2MOLWEIGHT, 500.0.ToString, 0.1.ToString)
     End Sub
 
-    Private Sub txtUSERGAS3MOLWEIGHT_Validated(sender As Object, e As EventArgs)
+    Private Sub txtUSERGAS3MOLWEIGHT_Validated(sender As Object, e As EventArgs) Handles txtUSERGAS3MOLWEIGHT.Validated
         ValidateMe(txtUSERGAS3MOLWEIGHT, lblUSERGAS3MOLWEIGHT, 500.0.ToString, 0.1.ToString)
     End Sub
 
@@ -535,7 +535,7 @@ Partial Public Class frmPARAMETERS
 
     End Sub
 
-    Private Sub btnCALHISTORY_Click(sender As Object, e As EventArgs)
+    Private Sub btnCALHISTORY_Click(sender As Object, e As EventArgs) Handles btnCALHISTORY.Click
         ' Unlike the sensor and Modbus buttons, this opens the history screen without a password.
         ' The flag is set before Show, so a second click brings the open screen forward instead of
         ' showing it again.

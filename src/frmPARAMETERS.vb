@@ -31,6 +31,11 @@ Partial Public Class frmPARAMETERS
 
 #End Region ' GLOBAL DECLARATIONS
 
+    Private Sub btnCLOSE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCLOSE.Click
+        ' Hidden, not closed, so the window keeps its values for the next showing.
+        Me.Hide()
+    End Sub
+
     Public Sub Spinner(OnOrOff As Boolean)
         If OnOrOff = True Then
             picSPINNER.Visible = True : lblAPPLYCHANGES.Visible = True

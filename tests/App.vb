@@ -27,7 +27,7 @@ Public Module App
             .radTCP.Checked = True
             .txtIP1.Text = "127" : .txtIP2.Text = "0" : .txtIP3.Text = "0" : .txtIP4.Text = "1"
             .txtPORT.Text = Port.ToString
-            .comboSLAVEADDR.SelectedItem = Slave
+            .comboSLAVEADDR.SelectedIndex = Slave - 1
             Pump(200)
             .btnCONNECT.PerformClick()
             Return WaitFor(Function() .picTICK.Visible And .btnCONTINUE.Enabled, 5000)

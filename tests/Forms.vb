@@ -15,4 +15,44 @@ Public Module Forms
             Return QMA.My.MyProject.Forms.frmSENSORS
         End Get
     End Property
+    Public ReadOnly Property Parameters As frmPARAMETERS
+        Get
+            Return QMA.My.MyProject.Forms.frmPARAMETERS
+        End Get
+    End Property
+    Public ReadOnly Property Calibration As frmCALIBRATION
+        Get
+            Return QMA.My.MyProject.Forms.frmCALIBRATION
+        End Get
+    End Property
+    Public ReadOnly Property CalHistory As frmCALHISTORY
+        Get
+            Return QMA.My.MyProject.Forms.frmCALHISTORY
+        End Get
+    End Property
+    Public ReadOnly Property Monitor As frmMONITOR
+        Get
+            Return QMA.My.MyProject.Forms.frmMONITOR
+        End Get
+    End Property
+    Public ReadOnly Property Logging As frmLOGGING
+        Get
+            Return QMA.My.MyProject.Forms.frmLOGGING
+        End Get
+    End Property
+    Public ReadOnly Property About As frmABOUT
+        Get
+            Return QMA.My.MyProject.Forms.frmABOUT
+        End Get
+    End Property
+    Public ReadOnly Property Errors As frmERRORS
+        Get
+            Return QMA.My.MyProject.Forms.frmERRORS
+        End Get
+    End Property
+    Public ReadOnly Property ChartOptions As frmCHARTOPTIONS
+        Get
+            Return QMA.My.MyProject.Forms.frmCHARTOPTIONS
+        End Get
+    End Property
 End Module

@@ -12,7 +12,8 @@ Public Class Instrument
     Private ReadOnly Proc As Process
     Private ReadOnly Received As New List(Of String)
 
-    Public Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", ".."))
+    Public Shared ReadOnly Here As String = Path.GetDirectoryName(GetType(Instrument).Assembly.Location)
+    Public Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(Here, "..", "..", "..", ".."))
 
     Public Sub New(Optional ByVal Lines As String = "", Optional ByVal SerialDevice As String = Nothing)
         Dim listener As New TcpListener(IPAddress.Loopback, 0)
@@ -21,7 +22,7 @@ Public Class Instrument
         listener.Stop()
         Dim file As String = Path.GetTempFileName()
         IO.File.WriteAllText(file, IO.File.ReadAllText(Path.Combine(Root, "stubs", "Instrument", "registers.txt")) & vbLf & Lines & vbLf)
-        Dim args As String = """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Instrument.exe") & """ """ & file & """ --tcp " & Port
+        Dim args As String = """" & Path.Combine(Here, "Instrument.exe") & """ """ & file & """ --tcp " & Port
         If SerialDevice IsNot Nothing Then args &= " --serial " & SerialDevice
         Dim ready As New Threading.ManualResetEvent(False)
         Proc = New Process With {.StartInfo = New ProcessStartInfo("mono", args) With {.UseShellExecute = False, .RedirectStandardOutput = True}}
