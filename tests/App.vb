@@ -7,7 +7,7 @@ Public Module App
     Public Sub Start()
         If Console.Visible AndAlso Console.Line6.Text <> "" Then Return
         Console.Show()
-        Assert.True(WaitFor(Function() Console.Line6.Text = "Click the CONTINUE button to proceed." And Console.Line6.Visible, 30000))
+        Assert.True(WaitFor(Function() Console.Line6.Text = "Click the CONTINUE button to proceed." And Console.Line6.Visible, 30000), "Console lines: " & Console.Line1.Text & "/" & Console.Line6.Text & "/" & Console.Visible)
         Pump(600)
     End Sub
 

@@ -1,0 +1,72 @@
+''' <summary>The serial jobs, through classmodBUS, over a socat pty pair with the stand-in on the far end.</summary>
+<Collection("App")>
+Public Class SerialTests
+
+    Private Shared Function PtyPair(ByVal Device As String, ByVal FarEnd As String) As Process
+        Dim socat As Process = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & Device & " pty,raw,echo=0,link=" & FarEnd) With {.UseShellExecute = False})
+        Dim until As Date = Now.AddSeconds(5)
+        While Not (File.Exists(Device) And File.Exists(FarEnd)) And Now < until
+            Threading.Thread.Sleep(50)
+        End While
+        Return socat
+    End Function
+
+    ''' <summary>Picks Device in the console's list (listing the ports afresh, as reconnecting does) and connects.</summary>
+    Private Shared Function ConnectSerial(ByVal Device As String) As Boolean
+        BackToConsole()
+        If Not Console.comboCOMMNUM.Items.Contains(Device) Then Console.InitMe() : Console.StartRoutine()
+        Console.radSERIAL.Checked = True
+        Console.comboCOMMNUM.SelectedItem = Device
+        Console.comboSLAVEADDR.SelectedIndex = 0
+        Console.btnCONNECT.PerformClick()
+        Return Console.picTICK.Visible And Console.btnCONTINUE.Enabled
+    End Function
+
+    <Fact>
+    Public Sub ConnectOnTheInstrumentsPortGetsTheTickAndAPortThatWontOpenItsMessage()
+        Dim socat As Process = PtyPair("/dev/ttyUSB40", "/tmp/qma-tty40")
+        Try
+            Using inst As New Instrument(SerialDevice:="/tmp/qma-tty40")
+                If Not File.Exists("/dev/ttyUSB41") Then Process.Start("ln", "-s /nonexistent/tty /dev/ttyUSB41").WaitForExit()
+                Run(Sub()
+                        Messages.Clear()
+                        Answer("OK")
+                        Assert.False(ConnectSerial("/dev/ttyUSB41"))
+                        Assert.Contains("Serial port /dev/ttyUSB41 could not be opened.", Messages)
+                        Assert.True(Console.btnCONNECT.Enabled And Console.picCROSS.Visible)
+                        Assert.True(ConnectSerial("/dev/ttyUSB40"))
+                    End Sub)
+            End Using
+        Finally
+            socat.Kill()
+            File.Delete("/dev/ttyUSB41")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ContinueOverSerialPollsTheInstrumentAndWritesReachIt()
+        Dim socat As Process = PtyPair("/dev/ttyUSB42", "/tmp/qma-tty42")
+        Try
+            Using inst As New Instrument("229 1797", "/tmp/qma-tty42")
+                Run(Sub()
+                        Assert.True(ConnectSerial("/dev/ttyUSB42"))
+                        Console.btnCONTINUE.PerformClick()
+                        Assert.True(WaitFor(Function() Main.lblppmV.Text <> "-.-", 20000))
+                        Assert.Equal("12.345", Main.lblppmV.Text)
+                        Assert.Equal("-56.200", Main.lblDewPoint.Text)
+                        Assert.Equal("MEASUREMENT", Main.lblMODE.Text)
+                        Assert.Equal({"TRIP", "HI", "OK", "OK"}, {Main.AL1.Text, Main.AL2.Text, Main.AL3.Text, Main.AL4.Text})
+                        Assert.Equal("1.5", QMAVariables.CalCellPressure)
+                        Answer("Yes")
+                        Answer("OK")
+                        Raise(Main.AL1, "OnDoubleClick", EventArgs.Empty)
+                        Assert.True(inst.WaitForWrite(198, 74))
+                        BackToConsole()
+                    End Sub)
+            End Using
+        Finally
+            socat.Kill()
+        End Try
+    End Sub
+
+End Class
