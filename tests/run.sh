@@ -9,7 +9,7 @@ runner=$(find ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472 -name xu
 cd "$out"
 set +e
 LD_PRELOAD="$PWD/../../../../stubs/ptyserial.so" MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" \
-  mono "$runner" QMA.Tests.dll -noappdomain -noshadow -parallel none | tee /tmp/qma-tests.log
+  mono "$runner" QMA.Tests.dll -appdomains required -noshadow -parallel none | tee /tmp/qma-tests.log
 status=${PIPESTATUS[0]}
 set -e
 # The plain closing line: N passed, N failed.
