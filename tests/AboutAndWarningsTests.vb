@@ -28,22 +28,18 @@ Public Class AboutAndWarningsTests
 
     <Fact>
     Public Sub AboutShowsTheInstrumentsNumbersAndWhetherANewVersionIsOut()
-        Using inst As New Instrument()
-            Run(Sub()
+        Session(Sub(inst)
                     ContinueTcp(inst.Port)
                     ShowAbout("1.0.1", "A new version of software is available.", Color.Chocolate)
                     Assert.Equal({"1.0.0", "2.05", "2.05", "4321", "123456"},
                                  {About.lblSOFTWAREVERSION.Text, About.lblCONTROLFIRMWARE.Text, About.lblOSCFIRMWARE.Text, About.lblOSCSERIAL.Text, About.lblINSTSERIAL.Text})
                     ShowAbout("1.0.0", "Your software is up-to-date", Color.DarkGreen)
-                    BackToConsole()
                 End Sub)
-        End Using
     End Sub
 
     <Fact>
     Public Sub AWarningShowsItsLinkAndTextAndClearedTheWindowSaysSo()
-        Using inst As New Instrument("230 4")
-            Run(Sub()
+        Session(Sub(inst)
                     ContinueTcp(inst.Port)
                     Assert.Equal("WARNINGS!", Main.lblSTATUS.Text)
                     Assert.True(Main.lblERRLINK.Visible)
@@ -56,9 +52,7 @@ Public Class AboutAndWarningsTests
                     Assert.False(Main.lblERRLINK.Visible)
                     Assert.Equal("There are no warnings.", Errors.txtWARNINGS.Text)
                     Errors.btnCLOSE.PerformClick()
-                    BackToConsole()
-                End Sub)
-        End Using
+                End Sub, "230 4")
     End Sub
 
 End Class

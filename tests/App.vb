@@ -41,4 +41,25 @@ Public Module App
         Assert.True(WaitFor(Function() Main.lblppmV.Text <> "-.-", 10000))
     End Sub
 
+    ''' <summary>
+    ''' Runs Action against a fresh instrument stand-in (its register file with Lines added), then,
+    ''' pass or fail, closes the program's windows and goes back to the console before the
+    ''' stand-in stops, so that the next test starts where a user would.
+    ''' </summary>
+    Public Sub Session(ByVal Action As Action(Of Instrument), Optional ByVal Lines As String = "", Optional ByVal SerialDevice As String = Nothing)
+        Using inst As New Instrument(Lines, SerialDevice)
+            Run(Sub()
+                    Try
+                        Action(inst)
+                    Finally
+                        For Each f As Form In {CType(Calibration, Form), CalHistory, Monitor, Sensors, Parameters, Logging, About, Errors, ChartOptions}
+                            f.Hide()
+                        Next
+                        CalFormShowing = False : CalHistoryFormShowing = False : SensorFormShowing = False
+                        BackToConsole()
+                    End Try
+                End Sub)
+        End Using
+    End Sub
+
 End Module

@@ -25,18 +25,16 @@ Public Class SerialTests
     <Fact>
     Public Sub ConnectOnTheInstrumentsPortGetsTheTickAndAPortThatWontOpenItsMessage()
         Dim socat As Process = PtyPair("/dev/ttyUSB40", "/tmp/qma-tty40")
+        If Not File.Exists("/dev/ttyUSB41") Then Process.Start("ln", "-s /nonexistent/tty /dev/ttyUSB41").WaitForExit()
         Try
-            Using inst As New Instrument(SerialDevice:="/tmp/qma-tty40")
-                If Not File.Exists("/dev/ttyUSB41") Then Process.Start("ln", "-s /nonexistent/tty /dev/ttyUSB41").WaitForExit()
-                Run(Sub()
+            Session(Sub(inst)
                         Messages.Clear()
                         Answer("OK")
                         Assert.False(ConnectSerial("/dev/ttyUSB41"))
                         Assert.Contains("Serial port /dev/ttyUSB41 could not be opened.", Messages)
                         Assert.True(Console.btnCONNECT.Enabled And Console.picCROSS.Visible)
                         Assert.True(ConnectSerial("/dev/ttyUSB40"))
-                    End Sub)
-            End Using
+                    End Sub, SerialDevice:="/tmp/qma-tty40")
         Finally
             socat.Kill()
             File.Delete("/dev/ttyUSB41")
@@ -47,8 +45,7 @@ Public Class SerialTests
     Public Sub ContinueOverSerialPollsTheInstrumentAndWritesReachIt()
         Dim socat As Process = PtyPair("/dev/ttyUSB42", "/tmp/qma-tty42")
         Try
-            Using inst As New Instrument("229 1797", "/tmp/qma-tty42")
-                Run(Sub()
+            Session(Sub(inst)
                         Assert.True(ConnectSerial("/dev/ttyUSB42"))
                         Console.btnCONTINUE.PerformClick()
                         Assert.True(WaitFor(Function() Main.lblppmV.Text <> "-.-", 20000))
@@ -61,9 +58,7 @@ Public Class SerialTests
                         Answer("OK")
                         Raise(Main.AL1, "OnDoubleClick", EventArgs.Empty)
                         Assert.True(inst.WaitForWrite(198, 74))
-                        BackToConsole()
-                    End Sub)
-            End Using
+                    End Sub, "229 1797", "/tmp/qma-tty42")
         Finally
             socat.Kill()
         End Try

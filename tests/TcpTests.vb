@@ -26,8 +26,7 @@ Public Class TcpTests
 
     <Fact>
     Public Sub ContinueShowsTheInstrumentsReadingsStatusAndAlarms()
-        Using inst As New Instrument()
-            Run(Sub()
+        Session(Sub(inst)
                     ContinueTcp(inst.Port)
                     With Main
                         Assert.Equal("12.345", .lblppmV.Text)
@@ -49,9 +48,7 @@ Public Class TcpTests
                     ' Registers 121 and 243 come from the ends of the second and third reads.
                     Assert.Equal("1.5", QMAVariables.CalCellPressure)
                     Assert.Equal("75.0", QMAVariables.DryerVolRemaining)
-                    BackToConsole()
                 End Sub)
-        End Using
     End Sub
 
     <Fact>
@@ -69,8 +66,7 @@ Public Class TcpTests
 
     <Fact>
     Public Sub FiveFailedReadsInARowGiveTheCommunicationsWarning()
-        Using inst As New Instrument()
-            Run(Sub()
+        Session(Sub(inst)
                     ContinueTcp(inst.Port)
                     Messages.Clear()
                     ' The instrument does not answer at this address, so every read times out.
@@ -78,15 +74,12 @@ Public Class TcpTests
                     Answer("OK")
                     Assert.True(WaitFor(Function() Messages.Any(Function(m) m.Contains("problem with the modBUS TCP communications")), 30000))
                     TCPmodBUS.Slave = 1
-                    BackToConsole()
                 End Sub)
-        End Using
     End Sub
 
     <Fact>
     Public Sub DoubleClickingALatchedAlarmResetsItsTrip()
-        Using inst As New Instrument("229 1797")
-            Run(Sub()
+        Session(Sub(inst)
                     ContinueTcp(inst.Port)
                     Assert.Equal("TRIP", Main.AL1.Text)
                     Messages.Clear()
@@ -95,15 +88,12 @@ Public Class TcpTests
                     Raise(Main.AL1, "OnDoubleClick", EventArgs.Empty)
                     Assert.True(inst.WaitForWrite(198, 74))
                     Assert.Contains("Alarm 1 trip reset successfully", Messages)
-                    BackToConsole()
-                End Sub)
-        End Using
+                End Sub, "229 1797")
     End Sub
 
     <Fact>
     Public Sub FieldCalibrationStartWritesItsSettingsThenStartsAndAbortStops()
-        Using inst As New Instrument()
-            Run(Sub()
+        Session(Sub(inst)
                     ContinueTcp(inst.Port)
                     Main.btnSETUP.PerformClick()
                     Parameters.btnCALIBRATION.PerformClick()
@@ -122,15 +112,12 @@ Public Class TcpTests
                     Assert.True(inst.WaitForWrite(198, 51))
                     Calibration.btnCLOSE.PerformClick()
                     Parameters.btnCLOSE.PerformClick()
-                    BackToConsole()
                 End Sub)
-        End Using
     End Sub
 
     <Fact>
     Public Sub FieldCalibrationIsNotStartedWhileTheOvenIsUnstable()
-        Using inst As New Instrument("230 1")
-            Run(Sub()
+        Session(Sub(inst)
                     ContinueTcp(inst.Port)
                     Main.btnSETUP.PerformClick()
                     Parameters.btnCALIBRATION.PerformClick()
@@ -145,15 +132,12 @@ Public Class TcpTests
                     Assert.Contains("118 4", inst.Writes())
                     Calibration.btnCLOSE.PerformClick()
                     Parameters.btnCLOSE.PerformClick()
-                    BackToConsole()
-                End Sub)
-        End Using
+                End Sub, "230 1")
     End Sub
 
     <Fact>
     Public Sub ApplyingAnEarlierCorrectionFactorWritesItAndTodaysDate()
-        Using inst As New Instrument()
-            Run(Sub()
+        Session(Sub(inst)
                     ContinueTcp(inst.Port)
                     Main.btnSETUP.PerformClick()
                     Parameters.btnCALHISTORY.PerformClick()
@@ -167,15 +151,12 @@ Public Class TcpTests
                     Assert.Equal({"29 58354", "28 30234"}, inst.Writes())
                     CalHistory.btnCLOSE.PerformClick()
                     Parameters.btnCLOSE.PerformClick()
-                    BackToConsole()
                 End Sub)
-        End Using
     End Sub
 
     <Fact>
     Public Sub TheMainWindowsConnectReturnsToTheConsoleAndConnectsAgainAndQuitAsks()
-        Using inst As New Instrument()
-            Run(Sub()
+        Session(Sub(inst)
                     ContinueTcp(inst.Port)
                     Messages.Clear()
                     Answer("Cancel")
@@ -188,9 +169,7 @@ Public Class TcpTests
                     BackToConsole()
                     Assert.False(Main.Visible)
                     ContinueTcp(inst.Port)
-                    BackToConsole()
                 End Sub)
-        End Using
     End Sub
 
 End Class
