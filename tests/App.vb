@@ -57,6 +57,7 @@ Public Module App
                         Next
                         CalFormShowing = False : CalHistoryFormShowing = False : SensorFormShowing = False
                         BackToConsole()
+                        Forms.Reset()
                     End Try
                 End Sub)
         End Using

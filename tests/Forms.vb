@@ -55,4 +55,18 @@ Public Module Forms
             Return QMA.My.MyProject.Forms.frmCHARTOPTIONS
         End Get
     End Property
+    Public ReadOnly Property Password As frmPASSWORD
+        Get
+            Return QMA.My.MyProject.Forms.frmPASSWORD
+        End Get
+    End Property
+
+    ''' <summary>Drops the secondary windows, so the next test gets them new, as a fresh start does.</summary>
+    Public Sub Reset()
+        With QMA.My.MyProject.Forms
+            .frmPARAMETERS = Nothing : .frmCALIBRATION = Nothing : .frmCALHISTORY = Nothing : .frmMONITOR = Nothing
+            .frmSENSORS = Nothing : .frmLOGGING = Nothing : .frmABOUT = Nothing : .frmERRORS = Nothing : .frmCHARTOPTIONS = Nothing
+        End With
+        CalFormLoaded = False : ParamFormLoaded = False : SensorFormLoaded = False : CalHistoryFormLoaded = False
+    End Sub
 End Module
