@@ -13,9 +13,10 @@ Public Class frmPASSWORD
         txtPASSWORD.Text = ""
         If ShowDialog() = DialogResult.OK Then
             If CallingButton Is frmPARAMETERS.btnSENSOR Then
+                ' Shown first: the window's change marks start once it is loaded.
+                frmSENSORS.Show()
                 SensorFormShowing = True
                 SensorFormLoaded = True
-                frmSENSORS.Show()
                 frmSENSORS.BringToFront()
             ElseIf CallingButton Is frmPARAMETERS.btnSETDEFAULTS OrElse CallingButton Is frmSENSORS.btnSETDEFAULTS Then
                 frmPARAMETERS.SetDefaultsPending = True

@@ -7,7 +7,7 @@ Public Class ServiceTests
         WhenDialog(Sub(dialog)
                        Password.txtPASSWORD.Text = Text
                        Click(dialog, "OK")
-                       If dialog.DialogResult = DialogResult.None Then Click(dialog, "Cancel")
+                       If dialog.DialogResult = DialogResult.None Then dialog.BeginInvoke(Sub() Click(dialog, "Cancel"))
                    End Sub)
     End Sub
 

@@ -9,6 +9,7 @@ Imports System.Threading
 Public Module UI
 
     Private Context As SynchronizationContext
+    Private Stuck As Boolean
     Private ReadOnly DialogHandlers As New Queue(Of Action(Of Form))
     Private ReadOnly Handled As New HashSet(Of Form)
     ''' <summary>The text of every message box that has been answered.</summary>
@@ -31,14 +32,21 @@ Public Module UI
             loopThread.Start()
             ready.WaitOne()
         End If
+        If Stuck Then Throw New TimeoutException("An earlier test left the program's thread busy")
         Dim failure As Exception = Nothing
-        Context.Send(Sub(state)
+        Dim done As New ManualResetEvent(False)
+        Context.Post(Sub(state)
                          Try
                              Action()
                          Catch ex As Exception
                              failure = ex
                          End Try
+                         done.Set()
                      End Sub, Nothing)
+        If Not done.WaitOne(TimeSpan.FromMinutes(4)) Then
+            Stuck = True
+            Throw New TimeoutException("The test did not finish within four minutes")
+        End If
         If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
@@ -90,17 +98,23 @@ Public Module UI
     End Sub
 
     Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
-        Handled.RemoveWhere(Function(f) Not f.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Visible OrElse Not f.Modal OrElse Handled.Contains(f) Then Continue For
             Handled.Add(f)
+            ' A dialog shown again is answered again, even when no tick came in between.
+            Dim hidden As EventHandler = Nothing
+            hidden = Sub(s, ev)
+                         If f.Visible Then Return
+                         Handled.Remove(f)
+                         RemoveHandler f.VisibleChanged, hidden
+                     End Sub
+            AddHandler f.VisibleChanged, hidden
             Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
             If text IsNot Nothing Then Messages.Add(CStr(text.GetValue(f)))
-            If DialogHandlers.Count > 0 Then
-                DialogHandlers.Dequeue()(f)
-            Else
-                f.Controls.OfType(Of Button)().First().PerformClick()
-            End If
+            ' Answered from a posted message, not from inside this tick, so that a dialog the
+            ' answer opens is seen by the next tick.
+            Dim handler As Action(Of Form) = If(DialogHandlers.Count > 0, DialogHandlers.Dequeue(), Sub(d) d.Controls.OfType(Of Button)().First().PerformClick())
+            f.BeginInvoke(handler, f)
         Next
     End Sub
 
