@@ -86,7 +86,7 @@ Public Class classmodBUS
     End Function
 
     ''' <summary>CRC-16/MODBUS of the first Count bytes, low byte first on the line.</summary>
-    Public Shared Function CRC16(ByVal Data() As Byte, ByVal Count As Integer) As Integer
+    Private Shared Function CRC16(ByVal Data() As Byte, ByVal Count As Integer) As Integer
         Dim crc As Integer = &HFFFF
         For i As Integer = 0 To Count - 1
             crc = crc Xor Data(i)
