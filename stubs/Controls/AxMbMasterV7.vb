@@ -10,32 +10,25 @@ Imports System.Threading
 
 Namespace AxMBMASTERV7Lib
 
-    Public Class _DMbMasterV7Events_ConnectionEstablishedEvent
+    ''' <summary>The arguments of every event of the control: the connection it concerns.</summary>
+    Public Class MbMasterV7Event
         Public hConnect As Integer
-        Public Sub New(ByVal hConnect As Integer)
-            Me.hConnect = hConnect
-        End Sub
+    End Class
+
+    Public Class _DMbMasterV7Events_ConnectionEstablishedEvent
+        Inherits MbMasterV7Event
     End Class
 
     Public Class _DMbMasterV7Events_ConnectionDroppedEvent
-        Public hConnect As Integer
-        Public Sub New(ByVal hConnect As Integer)
-            Me.hConnect = hConnect
-        End Sub
+        Inherits MbMasterV7Event
     End Class
 
     Public Class _DMbMasterV7Events_SlaveReadResponseEvent
-        Public hConnect As Integer
-        Public Sub New(ByVal hConnect As Integer)
-            Me.hConnect = hConnect
-        End Sub
+        Inherits MbMasterV7Event
     End Class
 
     Public Class _DMbMasterV7Events_SlaveWriteResponseEvent
-        Public hConnect As Integer
-        Public Sub New(ByVal hConnect As Integer)
-            Me.hConnect = hConnect
-        End Sub
+        Inherits MbMasterV7Event
     End Class
 
     Public Class AxMbMasterV7
@@ -110,7 +103,7 @@ Namespace AxMBMASTERV7Lib
                 Dropped(s, h)
                 Return
             End Try
-            Raise(Sub() RaiseEvent ConnectionEstablished(Me, New _DMbMasterV7Events_ConnectionEstablishedEvent(h)))
+            Raise(Sub() RaiseEvent ConnectionEstablished(Me, New _DMbMasterV7Events_ConnectionEstablishedEvent With {.hConnect = h}))
             Dim header(6) As Byte
             Try
                 Do
@@ -163,12 +156,12 @@ Namespace AxMBMASTERV7Lib
             If req.FunctionCode = 3 Then
                 Raise(Sub()
                           LastRead = req
-                          RaiseEvent SlaveReadResponse(Me, New _DMbMasterV7Events_SlaveReadResponseEvent(h))
+                          RaiseEvent SlaveReadResponse(Me, New _DMbMasterV7Events_SlaveReadResponseEvent With {.hConnect = h})
                       End Sub)
             Else
                 Raise(Sub()
                           LastWrite = req
-                          RaiseEvent SlaveWriteResponse(Me, New _DMbMasterV7Events_SlaveWriteResponseEvent(h))
+                          RaiseEvent SlaveWriteResponse(Me, New _DMbMasterV7Events_SlaveWriteResponseEvent With {.hConnect = h})
                       End Sub)
             End If
         End Sub
@@ -183,7 +176,7 @@ Namespace AxMBMASTERV7Lib
                 s.Close()
             Catch ex As Exception
             End Try
-            Raise(Sub() RaiseEvent ConnectionDropped(Me, New _DMbMasterV7Events_ConnectionDroppedEvent(h)))
+            Raise(Sub() RaiseEvent ConnectionDropped(Me, New _DMbMasterV7Events_ConnectionDroppedEvent With {.hConnect = h}))
         End Sub
 
         Private Sub CloseQuietly()
