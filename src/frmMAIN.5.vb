@@ -393,7 +393,7 @@ Partial Public Class frmMAIN
             If Response = MsgBoxResult.Ok Then
                 ConnectMe(False)  ' Go back to the connection screen
             ElseIf Response = MsgBoxResult.Cancel Then
-                Application.Exit()
+                ExitApp(False)
             End If
         End If
         ' The counter is incremented before the Select, so the Case values are the step just
