@@ -35,6 +35,7 @@ Public Class frmCONNECT
 
     Private Sub InitConnectConsole()
         ConnectOrNot(False)
+        comboCOMMNUM.Items.Clear() : comboSLAVEADDR.Items.Clear()
         For Each s As String In My.Computer.Ports.SerialPortNames
             comboCOMMNUM.Items.Add(s)
         Next

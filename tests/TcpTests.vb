@@ -168,6 +168,10 @@ Public Class TcpTests
                     Assert.Contains("Are you sure you want to quit?", Messages)
                     BackToConsole()
                     Assert.False(Main.Visible)
+                    ' The console's lists are filled afresh on each return, not added to.
+                    Assert.Equal(Enumerable.Range(1, 31), Console.comboSLAVEADDR.Items.Cast(Of Integer))
+                    Assert.Equal(Console.comboCOMMNUM.Items.Cast(Of String).Distinct().Count(), Console.comboCOMMNUM.Items.Count)
+                    Assert.Equal({0, 0}, {Console.comboSLAVEADDR.SelectedIndex, Console.comboCOMMNUM.SelectedIndex})
                     ContinueTcp(inst.Port)
                 End Sub)
     End Sub
