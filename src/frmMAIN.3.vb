@@ -26,10 +26,10 @@ Partial Public Class frmMAIN
                 SetText("MANUAL", frmMONITOR.lblCALTRIGGER)
             End If
             Try
-                ' Date.Parse reads this day/month/year string using the current culture. If
-                ' parsing fails, the label shows "Date error" and the rest of the window still
-                ' updates.
-                Dim TempDate As Date = Date.Parse(QMAVariables.LastCalibration.Day & "/" & QMAVariables.LastCalibration.Month & "/" & QMAVariables.LastCalibration.Year)
+                ' The date is built from its parts (the year counts from 2000), so it does not
+                ' depend on the culture. If a part is out of range, the label shows "Date error"
+                ' and the rest of the window still updates.
+                Dim TempDate As New Date(2000 + CInt(QMAVariables.LastCalibration.Year), CInt(QMAVariables.LastCalibration.Month), CInt(QMAVariables.LastCalibration.Day))
                 SetText(TempDate, frmMONITOR.lblCALDATE)
             Catch ex As Exception
                 SetText("Date error", frmMONITOR.lblCALDATE)

@@ -91,16 +91,18 @@ Public Class ParametersTests
                     Assert.Equal({"INTERNAL", "MANUAL", "ON", "7", "2"}, {Calibration.lblGASSOURCENOW.Text, Calibration.lblMANAUTO.Text, Calibration.lblHOLD.Text, Calibration.lblCALINTERVAL.Text, Calibration.lblHOUROFDAY.Text})
                     Parameters.btnCALHISTORY.PerformClick()
                     Assert.True(WaitFor(Function() CalHistory.lblSCF.Text = "1.023"))
-                    Assert.Equal({"10/11/26", "Auto", "Internal"}, {CalHistory.lblDATE.Text, CalHistory.lblCALMETHOD.Text, CalHistory.lblCALSOURCE.Text})
+                    Assert.Equal({"17/9/26", "Auto", "Internal"}, {CalHistory.lblDATE.Text, CalHistory.lblCALMETHOD.Text, CalHistory.lblCALSOURCE.Text})
                     Parameters.btnMONITOR.PerformClick()
                     Assert.True(WaitFor(Function() Monitor.lblBEATFR.Text = "2345.6780"))
                     Assert.Equal({"123.4567", "1.023", "INTERNAL", "AUTOMATIC", "75.0", "400"},
                                  {Monitor.lblDELTAF.Text, Monitor.lblCORRECTIONFACTOR.Text, Monitor.lblCALSOURCE.Text, Monitor.lblCALTRIGGER.Text, Monitor.lblDRYERCAPACITY.Text, Monitor.lblMOISTGENLIFE.Text})
+                    ' Built from day 17, month 9 and year 26, whatever order the culture writes them in.
+                    Assert.Equal(CStr(New Date(2026, 9, 17)), Monitor.lblCALDATE.Text)
                     CType(Monitor.Controls.Find("btnCOPY", True)(0), Button).PerformClick()
                     Assert.True(Clipboard.ContainsImage())
                     Monitor.btnCLOSE.PerformClick()
                     Assert.True(Parameters.btnMONITOR.Enabled)
-                End Sub)
+                End Sub, "28 35994")
     End Sub
 
 End Class
