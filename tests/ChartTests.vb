@@ -25,6 +25,8 @@ Public Class ChartTests
                     ChartOptions.btnSHOWALL.PerformClick()
 
                     ChartOptions.comboSCALETO.SelectedIndex = 1
+                    ' Manual scaling starts from the range in view: the beat frequency down to the dew point.
+                    Assert.Equal({"2346", "-56"}, {ChartOptions.txtYMAX.Text, ChartOptions.txtYMIN.Text})
                     ChartOptions.txtYMIN.Text = "-10"
                     ChartOptions.txtYMAX.Text = "50"
                     Assert.Equal({-10.0, 50.0}, {Main.Chart.YAxisMin, Main.Chart.YAxisMax})

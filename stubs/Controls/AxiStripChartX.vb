@@ -59,7 +59,20 @@ Namespace AxiStripChartXControl
 
         Public Property XAxisMin As Double
         Public Property XAxisMax As Double = 1 / 144
-        Public Property AutoScaleEnabled As Boolean = True
+        Private AutoScale As Boolean = True
+        Public Property AutoScaleEnabled As Boolean
+            Get
+                Return AutoScale
+            End Get
+            Set(ByVal value As Boolean)
+                ' Turning autoscale off keeps the range in view as the manual range.
+                If AutoScale And Not value Then
+                    Dim range() As Double = YRange()
+                    ManualYMin = range(0) : ManualYMax = range(1)
+                End If
+                AutoScale = value
+            End Set
+        End Property
         Public Property AutoScaleMaxAdjustEnabled As Boolean = True
         Public Property AutoScaleMinAdjustEnabled As Boolean = True
         Public Property EnableDataDrawMinMax As Boolean
