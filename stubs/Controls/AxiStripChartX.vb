@@ -19,24 +19,19 @@ End Namespace
 
 Namespace AxiStripChartXControl
 
-    Public Class IiStripChartXEvents_OnMouseDownEvent
+    ''' <summary>The arguments of both mouse events: the button as the control numbers it, and where.</summary>
+    Public Class StripChartMouseEvent
         Public button As Short
-        Public shift As Short
         Public x As Integer
         Public y As Integer
-        Public Sub New(ByVal button As Short, ByVal shift As Short, ByVal x As Integer, ByVal y As Integer)
-            Me.button = button : Me.shift = shift : Me.x = x : Me.y = y
-        End Sub
+    End Class
+
+    Public Class IiStripChartXEvents_OnMouseDownEvent
+        Inherits StripChartMouseEvent
     End Class
 
     Public Class IiStripChartXEvents_OnMouseMoveEvent
-        Public button As Short
-        Public shift As Short
-        Public x As Integer
-        Public y As Integer
-        Public Sub New(ByVal button As Short, ByVal shift As Short, ByVal x As Integer, ByVal y As Integer)
-            Me.button = button : Me.shift = shift : Me.x = x : Me.y = y
-        End Sub
+        Inherits StripChartMouseEvent
     End Class
 
     Public Class AxiStripChartX
@@ -234,11 +229,11 @@ Namespace AxiStripChartXControl
         End Sub
 
         Private Sub ChartMouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MyBase.MouseDown
-            RaiseEvent OnMouseDown(Me, New IiStripChartXEvents_OnMouseDownEvent(ButtonNumber(e.Button), 0, e.X, e.Y))
+            RaiseEvent OnMouseDown(Me, New IiStripChartXEvents_OnMouseDownEvent With {.button = ButtonNumber(e.Button), .x = e.X, .y = e.Y})
         End Sub
 
         Private Sub ChartMouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MyBase.MouseMove
-            RaiseEvent OnMouseMove(Me, New IiStripChartXEvents_OnMouseMoveEvent(ButtonNumber(e.Button), 0, e.X, e.Y))
+            RaiseEvent OnMouseMove(Me, New IiStripChartXEvents_OnMouseMoveEvent With {.button = ButtonNumber(e.Button), .x = e.X, .y = e.Y})
         End Sub
 
         ''' <summary>1 for the left button, 2 for the right, 4 for the middle, as the control numbers them.</summary>
