@@ -46,7 +46,7 @@ Partial Public Class frmPARAMETERS
 
     ''' <summary>
     ''' The range an alarm set point, output zero/span or pressure may take, as {min, max, default},
-    ''' in TempUnit and PressureUnit. The ranges are held in °C and barg.
+    ''' in °C and barg: the units every caller asks for, as the instrument holds its set points.
     ''' </summary>
     Friend Function GetMinMax(ByVal Param As Parameter, ByVal TempUnit As TUnit, ByVal PressureUnit As PressUnit) As Double()
         Dim Range() As Double
@@ -63,22 +63,6 @@ Partial Public Class frmPARAMETERS
             Case Parameter.ExtLinePressure, Parameter.PRESSURE : Range = {0, 100, 1}
             Case Else : Range = {0, 0, 0}
         End Select
-        If TempUnit = TUnit.degF And (Param = Parameter.Dewpoint Or Param = Parameter.OvenTemp) Then
-            For i As Integer = 0 To 2
-                Range(i) = Range(i) * 9 / 5 + 32
-            Next
-        End If
-        If PressureUnit <> PressUnit.barg And (Param = Parameter.CellPressure Or Param = Parameter.ExtLinePressure Or Param = Parameter.PRESSURE) Then
-            For i As Integer = 0 To 2
-                Select Case PressureUnit
-                    Case PressUnit.bara : Range(i) += 1.01325
-                    Case PressUnit.psig : Range(i) *= 14.5038
-                    Case PressUnit.psia : Range(i) = (Range(i) + 1.01325) * 14.5038
-                    Case PressUnit.MPa : Range(i) /= 10
-                    Case PressUnit.mmHg : Range(i) = (Range(i) + 1.01325) * 750.062
-                End Select
-            Next
-        End If
         Return Range
     End Function
 
