@@ -25,12 +25,11 @@ Public Class classmodBUS
 
     Private Const WriteTimeOut As Integer = 800
     Private Port As SerialPort
-    Private PortTrace As IO.TextWriter
 
     ''' <summary>
     ''' Opens the port (closing one already open) and answers whether it opened. RtsEnable raises
-    ''' the RTS line, for converters that key their transmitter with it; Trace, where given, gets
-    ''' every frame sent and received in hex.
+    ''' the RTS line, for converters that key their transmitter with it. Every caller passes Nothing
+    ''' for Trace, here and on reads, so no frames are traced.
     ''' </summary>
     Public Function Connect(ByVal PortName As String, ByVal Baud As modBUSBaud, ByVal DataBits As modBUSDataBits, ByVal Parity As modBUSParity,
                             ByVal Stops As modbusStopBits, ByVal RtsEnable As Boolean, ByVal Trace As IO.TextWriter) As Boolean
@@ -38,7 +37,6 @@ Public Class classmodBUS
             If Port IsNot Nothing Then Port.Close()
             Port = New SerialPort(PortName, Baud, CType(Parity, Parity), DataBits, CType(Stops, StopBits))
             Port.RtsEnable = RtsEnable
-            PortTrace = Trace
             Port.Open()
             STATUS = "OK"
             Return True
@@ -55,7 +53,7 @@ Public Class classmodBUS
 
     ''' <summary>Function 3: reads Count registers from Start into modBUSRegisters(Start) onward.</summary>
     Public Function ReadRegister(ByVal Slave As Integer, ByVal Start As Integer, ByVal Count As Integer, ByVal TimeOut As Integer, ByVal Trace As IO.TextWriter) As Boolean
-        Dim reply() As Byte = Transact(Request(Slave, 3, Start, Count), 5 + 2 * Count, TimeOut, Trace)
+        Dim reply() As Byte = Transact(Request(Slave, 3, Start, Count), 5 + 2 * Count, TimeOut)
         If reply Is Nothing Then Return False
         If reply(2) <> 2 * Count Then
             STATUS = "Wrong byte count"
@@ -70,7 +68,7 @@ Public Class classmodBUS
     ''' <summary>Function 6: writes Value to register Address; True when the echo matches.</summary>
     Public Function WriteRegister(ByVal Slave As Integer, ByVal Address As Integer, ByVal Value As Integer) As Boolean
         Dim frame() As Byte = Request(Slave, 6, Address, Value And &HFFFF)
-        Dim reply() As Byte = Transact(frame, 8, WriteTimeOut, Nothing)
+        Dim reply() As Byte = Transact(frame, 8, WriteTimeOut)
         If reply Is Nothing Then Return False
         For i As Integer = 2 To 5
             If reply(i) <> frame(i) Then
@@ -101,7 +99,7 @@ Public Class classmodBUS
     ''' Sends the request with its CRC and reads the reply within TimeOut ms; answers the checked
     ''' reply, or Nothing with STATUS saying what went wrong.
     ''' </summary>
-    Private Function Transact(ByVal Pdu() As Byte, ByVal ExpectedLength As Integer, ByVal TimeOut As Integer, ByVal Trace As IO.TextWriter) As Byte()
+    Private Function Transact(ByVal Pdu() As Byte, ByVal ExpectedLength As Integer, ByVal TimeOut As Integer) As Byte()
         If Port Is Nothing OrElse Not Port.IsOpen Then
             STATUS = "Port not open"
             Return Nothing
@@ -116,7 +114,6 @@ Public Class classmodBUS
         Try
             Port.DiscardInBuffer()
             Port.Write(frame, 0, frame.Length)
-            Log(Trace, "TX", frame, frame.Length)
             Dim GiveUp As Date = Now.AddMilliseconds(TimeOut)
             While got < ExpectedLength
                 Dim left As Integer = CInt((GiveUp - Now).TotalMilliseconds)
@@ -131,7 +128,6 @@ Public Class classmodBUS
             STATUS = ex.Message
             Return Nothing
         End Try
-        Log(Trace, "RX", reply, got)
         If got < ExpectedLength Then
             STATUS = "Timeout"
         ElseIf reply(0) <> Pdu(0) Then
@@ -148,11 +144,5 @@ Public Class classmodBUS
         End If
         Return Nothing
     End Function
-
-    Private Sub Log(ByVal Trace As IO.TextWriter, ByVal Direction As String, ByVal Frame() As Byte, ByVal Count As Integer)
-        For Each writer As IO.TextWriter In {Trace, PortTrace}
-            If writer IsNot Nothing Then writer.WriteLine(Direction & " " & BitConverter.ToString(Frame, 0, Count))
-        Next
-    End Sub
 
 End Class
