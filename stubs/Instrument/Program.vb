@@ -138,9 +138,9 @@ Module Program
         Return True
     End Function
 
-    Private Function CRC16(ByVal Data() As Byte, ByVal Offset As Integer, ByVal Count As Integer) As Integer
+    Private Function CRC16(ByVal Data() As Byte, ByVal Count As Integer) As Integer
         Dim crc As Integer = &HFFFF
-        For i As Integer = Offset To Offset + Count - 1
+        For i As Integer = 0 To Count - 1
             crc = crc Xor Data(i)
             For b As Integer = 1 To 8
                 If (crc And 1) <> 0 Then crc = (crc >> 1) Xor &HA001 Else crc >>= 1
@@ -165,7 +165,7 @@ Module Program
                 Next
                 While buffer.Count >= 8
                     Dim frame() As Byte = buffer.GetRange(0, 8).ToArray()
-                    If CRC16(frame, 0, 6) <> frame(6) + 256 * frame(7) Then
+                    If CRC16(frame, 6) <> frame(6) + 256 * frame(7) Then
                         buffer.RemoveAt(0)
                         Continue While
                     End If
@@ -175,7 +175,7 @@ Module Program
                     Dim out(reply.Length + 2) As Byte
                     out(0) = frame(0)
                     reply.CopyTo(out, 1)
-                    Dim crc As Integer = CRC16(out, 0, reply.Length + 1)
+                    Dim crc As Integer = CRC16(out, reply.Length + 1)
                     out(reply.Length + 1) = CByte(crc And 255)
                     out(reply.Length + 2) = CByte(crc >> 8)
                     line.Write(out, 0, out.Length)
