@@ -447,8 +447,9 @@ Partial Public Class frmMAIN
         ' step, so a full cycle is 37 ticks.
         Select Case modBUSSERIALCounter
             ' Each cycle begins by clearing the registers and the error state, so a later block
-            ' never sees values from the previous cycle.
-            Case 1 : SERIALmodBUSErrors = 0 : ClearRegisters() : modBUSError = False : modBUSRet = SerialmodBUS.ReadHOLDINGREGISTERS(SerialSlave, 1, 40, 400, Nothing)      'try to read the first 40 registers (ignore the end)
+            ' never sees values from the previous cycle. The error count is kept until a cycle
+            ' completes, so a first block that keeps failing still reaches five.
+            Case 1 : ClearRegisters() : modBUSError = False : modBUSRet = SerialmodBUS.ReadHOLDINGREGISTERS(SerialSlave, 1, 40, 400, Nothing)      'try to read the first 40 registers (ignore the end)
             Case 6 : If modBUSRet = True And SerialmodBUS.STATUS = "OK" Then MergeRegisters(SerialmodBUS.modBUSRegisters, 1, 40) Else CheckmodBUSErrors(modBUSSERIALCounter)
             Case 7 : modBUSRet = SerialmodBUS.ReadHOLDINGREGISTERS(SerialSlave, 41, 40, 400, Nothing)                                                                          'read next 40 registers
             Case 12 : If modBUSRet = True And SerialmodBUS.STATUS = "OK" Then MergeRegisters(SerialmodBUS.modBUSRegisters, 41, 40) Else CheckmodBUSErrors(modBUSSERIALCounter)
@@ -466,6 +467,7 @@ Partial Public Class frmMAIN
 
                 'start grabbing the process registers
                 If modBUSError = False Then
+                    SERIALmodBUSErrors = 0
                     ProcessFirstBlock(Registers)
                     ProcessModBUSMainBlock(Registers)
                     LEDState(LED.COMMS, True)

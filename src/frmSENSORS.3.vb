@@ -120,7 +120,7 @@ Partial Public Class frmSENSORS
             ' Day alone changed: the set point byte is kept from the polled copy of 114.
             If IsRed(adjDAY) Then ' write moisture generator day
                 'keep setpoint at high byte
-                rBitMask = (TCPmodBUS.Registers(114) And &HFF00)
+                rBitMask = (GetRegister(114) And &HFF00)
                 NewVal = Convert.ToUInt16(rBitMask + adjDAY.Value)
                 'write value to PLC
                 ok = WriteSingleRegister(114, NewVal)

@@ -58,7 +58,21 @@ Public Class SerialTests
                         Answer("OK")
                         Raise(Main.AL1, "OnDoubleClick", EventArgs.Empty)
                         Assert.True(inst.WaitForWrite(198, 74))
-                    End Sub, "229 1797", "/tmp/qma-tty42")
+                        ' The Service window keeps the oven set point of 114 when only the day is edited.
+                        Main.btnSETUP.PerformClick()
+                        ServiceTests.EnterPassword("QMA2013")
+                        Parameters.btnSENSOR.PerformClick()
+                        Assert.True(WaitFor(Function() Sensors.updownOVENSP.Value = 70 And Sensors.adjDAY.Value = 14, 10000))
+                        Sensors.adjDAY.Value = 15
+                        Sensors.btnAPPLY.PerformClick()
+                        Assert.True(inst.WaitForWrite(114, 17935, 15000), String.Join(", ", inst.Writes()))
+                        ' Five failed reads of the first block in a row give the warning.
+                        Messages.Clear()
+                        Answer("OK")
+                        SerialSlave = 7
+                        Assert.True(WaitFor(Function() Messages.Any(Function(m) m.Contains("problem with the modBUS communications")), 30000))
+                        SerialSlave = 1
+                    End Sub, "229 1797" & vbLf & "114 17934", "/tmp/qma-tty42")
         Finally
             socat.Kill()
         End Try

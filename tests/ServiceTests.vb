@@ -3,9 +3,11 @@
 Public Class ServiceTests
 
     ''' <summary>Answers the password dialog with Text, then (for a wrong one) its message and Cancel.</summary>
-    Private Shared Sub EnterPassword(ByVal Text As String)
+    Friend Shared Sub EnterPassword(ByVal Text As String)
         WhenDialog(Sub(dialog)
                        Password.txtPASSWORD.Text = Text
+                       ' Mono keeps the result of the dialog's last showing until it is set again.
+                       dialog.DialogResult = DialogResult.None
                        Click(dialog, "OK")
                        If dialog.DialogResult = DialogResult.None Then dialog.BeginInvoke(Sub() Click(dialog, "Cancel"))
                    End Sub)
