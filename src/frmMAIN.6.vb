@@ -52,8 +52,9 @@ Partial Public Class frmMAIN
 
     ''' <summary>
     ''' Decodes five past calibration records from consecutive register pairs, Registers(28)/(29)
-    ''' through Registers(36)/(37). The first word of each pair holds the date and the user-entry
-    ''' flag. The second holds the correction factor, bit 14 for external and bit 15 for auto.
+    ''' through Registers(36)/(37). The first word of each pair holds the date. The second holds
+    ''' the correction factor, bit 13 for a user entry (SCF applied), bit 14 for external and bit
+    ''' 15 for auto.
     ''' </summary>
     Private Sub ProcessCorrectionAndLastCal(ByVal Registers() As Integer)
         'extract the correction factors and calibration dates
@@ -83,8 +84,9 @@ Partial Public Class frmMAIN
             QMAVariables.LastCalibration.ManualOrAuto = GLOBALS.ManOrAuto.Manual
         End If
 
-        ' The user-entry flag is bit 13 of the date word, not of the factor word.
-        cal = (Byte6 And &H2000) = &H2000
+        ' The user-entry flag is bit 13 of the factor word; bit 13 of the date word is part of
+        ' the day.
+        cal = (Byte7 And &H2000) = &H2000
         If cal = True Then
             QMAVariables.LastCalibration.UserEntry = True
         Else
@@ -114,7 +116,7 @@ Partial Public Class frmMAIN
             QMAVariables.LastCalibration1.ManualOrAuto = GLOBALS.ManOrAuto.Manual
         End If
 
-        cal = (Byte15 And &H2000) = &H2000
+        cal = (Byte16 And &H2000) = &H2000
         If cal = True Then
             QMAVariables.LastCalibration1.UserEntry = True
         Else
@@ -144,7 +146,7 @@ Partial Public Class frmMAIN
             QMAVariables.LastCalibration2.ManualOrAuto = GLOBALS.ManOrAuto.Manual
         End If
 
-        cal = (Byte11 And &H2000) = &H2000
+        cal = (Byte12 And &H2000) = &H2000
         If cal = True Then
             QMAVariables.LastCalibration2.UserEntry = True
         Else
@@ -174,7 +176,7 @@ Partial Public Class frmMAIN
             QMAVariables.LastCalibration3.ManualOrAuto = GLOBALS.ManOrAuto.Manual
         End If
 
-        cal = (Byte13 And &H2000) = &H2000
+        cal = (Byte14 And &H2000) = &H2000
         If cal = True Then
             QMAVariables.LastCalibration3.UserEntry = True
         Else
@@ -204,7 +206,7 @@ Partial Public Class frmMAIN
             QMAVariables.LastCalibration4.ManualOrAuto = GLOBALS.ManOrAuto.Manual
         End If
 
-        cal = (Byte9 And &H2000) = &H2000
+        cal = (Byte10 And &H2000) = &H2000
         If cal = True Then
             QMAVariables.LastCalibration4.UserEntry = True
         Else

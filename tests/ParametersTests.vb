@@ -92,6 +92,8 @@ Public Class ParametersTests
                     Parameters.btnCALHISTORY.PerformClick()
                     Assert.True(WaitFor(Function() CalHistory.lblSCF.Text = "1.023"))
                     Assert.Equal({"17/9/26", "Auto", "Internal"}, {CalHistory.lblDATE.Text, CalHistory.lblCALMETHOD.Text, CalHistory.lblCALSOURCE.Text})
+                    ' The user-entry (SCF applied) flag is bit 13 of the factor word, whatever the day.
+                    Assert.Equal({"14/12/26", "No", "Internal", "Manual", "Yes"}, {CalHistory.lblDATE1.Text, CalHistory.lblUSERENTRY1.Text, CalHistory.lblCALSOURCE1.Text, CalHistory.lblCALMETHOD1.Text, CalHistory.lblUSERENTRY2.Text})
                     Parameters.btnMONITOR.PerformClick()
                     Assert.True(WaitFor(Function() Monitor.lblBEATFR.Text = "2345.6780"))
                     Assert.Equal({"123.4567", "1.023", "INTERNAL", "AUTOMATIC", "75.0", "400"},
@@ -102,7 +104,7 @@ Public Class ParametersTests
                     Assert.True(Clipboard.ContainsImage())
                     Monitor.btnCLOSE.PerformClick()
                     Assert.True(Parameters.btnMONITOR.Enabled)
-                End Sub, "28 35994")
+                End Sub, "28 35994" & vbLf & "30 30234" & vbLf & "33 58354")
     End Sub
 
 End Class
