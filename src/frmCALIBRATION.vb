@@ -144,9 +144,9 @@ Public Class frmCALIBRATION
 
         Dim ARR_ints(2) As Integer
         If IsRed(txtGASVALUE) = True Then
-            ' The Single is split into two 16-bit words for registers 26 and 27. The text must
-            ' parse as a Single or CType throws. If register 27 fails after 26 succeeded, the text
-            ' stays red and the whole pair is resent next time.
+            ' The Single is split into two 16-bit words for registers 26 and 27. Text that does
+            ' not parse as a Single throws, and the caller reports a failed write. If register 27
+            ' fails after 26 succeeded, the text stays red and the whole pair is resent next time.
             ARR_ints = GLOBALS.ConvertSingleToInts(CType(txtGASVALUE.Text, Single))
             boolWRITE = GLOBALS.WriteSingleRegister(26, ARR_ints(0))
             If boolWRITE = True Then
@@ -266,7 +266,13 @@ Public Class frmCALIBRATION
             'OK, send the command
             'The write is just about to take place
 
-            boolSUCCESS = WriteValues()
+            ' Text that will not convert to a number fails the write like a communication error,
+            ' so the flags, spinner and cursor below are still cleared.
+            Try
+                boolSUCCESS = WriteValues()
+            Catch ex As Exception
+                boolSUCCESS = False
+            End Try
 
             Spinner(False)
 

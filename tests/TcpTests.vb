@@ -110,6 +110,13 @@ Public Class TcpTests
                     Answer("OK")
                     Calibration.btnABORT.PerformClick()
                     Assert.True(inst.WaitForWrite(198, 51))
+                    ' Text that is not a number fails the write with its message, and polling goes on.
+                    Calibration.txtCALCYCLES.Text = "six"
+                    Messages.Clear()
+                    Answer("OK")
+                    Calibration.btnAPPLY.PerformClick()
+                    Assert.True(WaitFor(Function() Messages.Any(Function(m) m.StartsWith("Communication errors occured")), 10000))
+                    Assert.True(WaitFor(Function() Not MyCommsStatus.WritePending And Calibration.btnAPPLY.Enabled))
                     Calibration.btnCLOSE.PerformClick()
                     Parameters.btnCLOSE.PerformClick()
                 End Sub)
