@@ -264,7 +264,7 @@ Partial Public Class frmMAIN
         'Register 226
         'bit0 - bit 11 (12 bits) =cell pressure in set unit x 10 0.1 x cell pressure
         QMAVariables.PressureOfCellInSetUnit = GetPressureValue(Registers(226))
-        QMAVariables.PressureOfCellInSetUnit = Format(CSng(QMAVariables.PressureOfCellInSetUnit), "0" & separator & "00")
+        QMAVariables.PressureOfCellInSetUnit = Format(CSng(QMAVariables.PressureOfCellInSetUnit), "0.00")
         'Register 228
         'bit0 - bit 7 =cal. settling cycles count down value
         'bit 8 - bit 15 =cal cycles count down value

@@ -48,6 +48,15 @@ Public Class TcpTests
                     ' Registers 121 and 243 come from the ends of the second and third reads.
                     Assert.Equal("1.5", QMAVariables.CalCellPressure)
                     Assert.Equal("75.0", QMAVariables.DryerVolRemaining)
+                    ' Where the decimal separator is a comma, the cell pressure keeps its two decimals.
+                    Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+                    Try
+                        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+                        Assert.True(WaitFor(Function() Main.lblCELLPRESSURE.Text <> "1.02", 5000))
+                        Assert.Equal("1,02", Main.lblCELLPRESSURE.Text)
+                    Finally
+                        Threading.Thread.CurrentThread.CurrentCulture = culture
+                    End Try
                 End Sub)
     End Sub
 
