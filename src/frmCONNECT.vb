@@ -374,10 +374,10 @@ Public Class frmCONNECT
         If TCPmodBUS.Cmd = classmodBUSTCP.CMDType.READ_HOLDING_REGS Then
             ' Counter × 100 relies on the timer's default 100 ms interval, since the designer sets
             ' none. For example, with TimeOut 1000 the check gives up on the 11th tick. On timeout
-            ' only Connect is re-enabled; the cross and "not connected" stay as ConnectMe left
-            ' them.
+            ' Connect is re-enabled and the wait cursor set in ConnectMe restored; the cross and
+            ' "not connected" stay as ConnectMe left them.
             If modBUSTimerCounter * 100 > winTECHmodBUS.TimeOut Then
-                tmrCHECKMODBUSTCP.Stop() : btnCONNECT.Enabled = True
+                tmrCHECKMODBUSTCP.Stop() : btnCONNECT.Enabled = True : SetCursor(Me, Cursors.Default)
                 Exit Sub '...timeout so abort...
             End If
             If TCPmodBUS.RESULT = classmodBUSTCP.CommsResponse.OK Then
