@@ -393,7 +393,7 @@ ResetDate:
         ' seconds.
         HH = RegVal / 256 And 255
         MM = RegVal And 255
-        SS = SecReg / 256 And 255
+        SS = SecReg \ 256 And 255
         TempString = Format(HH, "00") & ":" & Format(MM, "00") & ":" & Format(SS, "00")
         Return TempString
     End Function
@@ -405,9 +405,9 @@ ResetDate:
         MM = MonthYrReg / 256 And 255
         YY = MonthYrReg And 255
         Try
-            ' The day/month/year text is parsed with the current culture, and the year is only the
-            ' low byte. Any text that does not parse shows "error".
-            TempDate = Format(CDate(DD & "/" & MM & "/" & YY), "Long date")
+            ' The date is built from its parts, whatever order the culture writes them in; the
+            ' year is the low byte, counted from 2000. A part out of range shows "error".
+            TempDate = Format(New Date(2000 + YY, MM, DD), "Long date")
         Catch ex As Exception
             TempDate = "error"
         End Try
