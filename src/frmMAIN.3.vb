@@ -237,9 +237,10 @@ Partial Public Class frmMAIN
             Chart.SetChannelData(11, -1, QMAVariables.DeltaF)
             Chart.SetChannelData(12, -1, QMAVariables.EnclosureTemperature)
             Chart.AddIndexTimeNow()
-            Chart.EndUpdate()
         Catch ex As Exception
 
+        Finally
+            Chart.EndUpdate()
         End Try
 
     End Sub
