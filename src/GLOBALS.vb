@@ -856,7 +856,7 @@ Module GLOBALS
     ''' word. Example: 1.0 gives bytes 00 00 80 3F, so Ints(0) = 16256 (&amp;H3F80) and Ints(1) = 0.
     ''' </summary>
     Public Function ConvertSingleToInts(ByVal SngValue As Single) As Integer()
-        Dim Ints(2) As Integer
+        Dim Ints(1) As Integer
         Dim val() As Byte = BitConverter.GetBytes(SngValue)
         Ints(1) = val(0) + (val(1)) * 256
         Ints(0) = val(2) + (val(3)) * 256
@@ -907,11 +907,11 @@ Module GLOBALS
                 Dim sr As New StreamReader(MyReleasesPath & "\QMAVersion.txt")
                 Dim VerString As String
                 VerString = sr.ReadLine()
+                sr.Close()
                 ' The first line must hold at least three dot-separated numbers. Fewer parts or
                 ' non-numeric parts throw and give CHECKERROR. The parts are compared as integers,
                 ' so 1.10.0 counts as newer than 1.9.0, and any fourth part is ignored.
                 StringArray = VerString.Split(New Char() {"."c})
-                sr.Close()
                 NEWVERSION.Major = StringArray(0)
                 NEWVERSION.Minor = StringArray(1)
                 NEWVERSION.Build = StringArray(2)
@@ -955,6 +955,7 @@ Module GLOBALS
     ''' download leaves the label unchanged.
     ''' </summary>
     Private Sub Completed(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+        CType(sender, Net.WebClient).Dispose()
         If Not e.Error Is Nothing Then
             frmABOUT.lblUPDATEINFO.ForeColor = Color.DarkRed
             frmABOUT.lblUPDATEINFO.Text = e.Error.Message

@@ -87,7 +87,7 @@ Public Class frmMONITOR
     ''' </summary>
     Private Function ConvertSingleToIntsAbduls(ByVal SngValue As Single) As Int32()
         Dim bValue() As Byte = BitConverter.GetBytes(SngValue)
-        Dim IntelInts(2) As Int32
+        Dim IntelInts(1) As Int32
 
         IntelInts(0) = bValue(0) + (bValue(1) * 256)
         IntelInts(1) = bValue(2) + (bValue(3) * 256)
