@@ -395,6 +395,7 @@ Partial Public Class frmMAIN
             ElseIf Response = MsgBoxResult.Cancel Then
                 ExitApp(False)
             End If
+            Exit Sub
         End If
         ' The counter is incremented before the Select, so the Case values are the step just
         ' reached. After a reset to 0, the next tick runs case 1.
