@@ -94,8 +94,8 @@ Partial Public Class frmMAIN
     ''' </summary>
     Private Sub comboFLOWUNIT_SelectionChangeCommitted(sender As Object, e As System.EventArgs) Handles comboFLOWUNIT.SelectionChangeCommitted
         Try
-            ' The file is replaced on each pick. If writing throws, the handler exits before the
-            ' unit and labels change.
+            ' The file is replaced on each pick. If writing throws, the handler says so and exits
+            ' before the unit and labels change.
             Dim objwriter As New System.IO.StreamWriter(Application.StartupPath & "\FlowUnits.txt")
             objwriter.WriteLine(comboFLOWUNIT.SelectedItem)
             objwriter.Close()
@@ -112,6 +112,7 @@ Partial Public Class frmMAIN
                 frmSENSORS.lblMFC_Flow.Text = "MFC flow s/p (sccm)"
             End If
         Catch ex As Exception
+            MsgBox("The flow unit could not be saved." & vbCr & ex.Message, MsgBoxStyle.Exclamation, "Flow unit")
         End Try
     End Sub
 
