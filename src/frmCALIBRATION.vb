@@ -454,7 +454,7 @@ Public Class frmCALIBRATION
         End If
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnSTARTCAL.Click
+    Private Sub btnSTARTCAL_Click(sender As Object, e As EventArgs) Handles btnSTARTCAL.Click
 
     End Sub
 

@@ -53,7 +53,7 @@ Public Class frmCHARTOPTIONS
         End With
     End Sub
 
-    Private Sub chkppmvV_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkppmV.CheckedChanged
+    Private Sub chkppmV_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkppmV.CheckedChanged
         ' The series line and its legend entry are always switched together, so the legend never
         ' lists a hidden series.
         If chkppmV.Checked = True Then

@@ -87,7 +87,7 @@ Partial Public Class frmMAIN
         ExitApp(True)
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmMAIN_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' get reading units ( Ml/min or sccm) - just return default in case of problem
         Dim reader As System.IO.StreamReader
         Dim s As String

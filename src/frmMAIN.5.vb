@@ -297,7 +297,7 @@ Partial Public Class frmMAIN
         frmERRORS.BringToFront()
     End Sub
 
-    Private Sub lblEXTSENVALUE_Click(sender As Object, e As EventArgs) Handles lblEXTPRESSURE.Click
+    Private Sub lblEXTPRESSURE_Click(sender As Object, e As EventArgs) Handles lblEXTPRESSURE.Click
 
     End Sub
 

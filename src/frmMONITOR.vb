@@ -95,14 +95,14 @@ Public Class frmMONITOR
         Return IntelInts
     End Function
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHELP.Click
+    Private Sub btnHELP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHELP.Click
         Dim s As String = "160"
 
         ' TopicId navigation takes the topic number as a string.
         Help.ShowHelp(Me, frmMAIN.HelpProvider1.HelpNamespace, HelpNavigator.TopicId, s)
     End Sub
 
-    Private Sub frmREADONLYPARAMS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMONITOR_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
     End Sub

@@ -442,13 +442,13 @@ Partial Public Class frmPARAMETERS
 
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMONITOR.Click
+    Private Sub btnMONITOR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMONITOR.Click
         'Start monitor
         frmMONITOR.Show()
         frmMONITOR.BringToFront()
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCALIBRATION.Click
+    Private Sub btnCALIBRATION_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCALIBRATION.Click
         'Start calibration
         If CalFormShowing Then
             frmCALIBRATION.BringToFront()
@@ -474,7 +474,7 @@ Partial Public Class frmPARAMETERS
 
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSETDEFAULTS.Click
+    Private Sub btnSETDEFAULTS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSETDEFAULTS.Click
         'Show set defaults form
         frmPASSWORD.ShowMe(btnSETDEFAULTS)
     End Sub

@@ -137,7 +137,7 @@ Partial Public Class frmPARAMETERS
         If mControl.ForeColor = Color.Red Then Return True Else Return False
     End Function
 
-    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles comboAL1PARAM.SelectedIndexChanged
+    Private Sub comboAL1PARAM_SelectedIndexChanged(sender As Object, e As EventArgs) Handles comboAL1PARAM.SelectedIndexChanged
 
         ' This compares the list index with the stored parameter number, so the combo items must
         ' stay in the same order as those numbers. Alarms is addressed by alarm number, 1 to 3 for
