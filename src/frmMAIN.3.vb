@@ -220,22 +220,21 @@ Partial Public Class frmMAIN
 
     Private Sub UpdateChart()
         Try
-            ' Channel numbers 0 to 12 fix which quantity each trace shows. All channels are set
-            ' before AddIndexTimeNow stamps them with one time.
+            ' All channels are set before AddIndexTimeNow stamps them with one time.
             Chart.BeginUpdate()
-            Chart.SetChannelData(0, -1, QMAVariables.MoistureppmV)
-            Chart.SetChannelData(1, -1, QMAVariables.MoistureppmW)
-            Chart.SetChannelData(2, -1, QMAVariables.Moisturemgm3)
-            Chart.SetChannelData(3, -1, QMAVariables.MoisturePA)
-            Chart.SetChannelData(4, -1, QMAVariables.Moisturelbmmscf)
-            Chart.SetChannelData(5, -1, QMAVariables.DewpointInSetUnit)
-            Chart.SetChannelData(6, -1, QMAVariables.OvenTempInSetUnit)
-            Chart.SetChannelData(7, -1, QMAVariables.FlowRate)
-            Chart.SetChannelData(8, -1, QMAVariables.PressureOfCellInSetUnit)
-            Chart.SetChannelData(9, -1, QMAVariables.ExtPressure)
-            Chart.SetChannelData(10, -1, QMAVariables.BeatFrequency)
-            Chart.SetChannelData(11, -1, QMAVariables.DeltaF)
-            Chart.SetChannelData(12, -1, QMAVariables.EnclosureTemperature)
+            Chart.SetChannelData(ChartChannels.chCH0_ppmV, -1, QMAVariables.MoistureppmV)
+            Chart.SetChannelData(ChartChannels.chCH1_ppmW, -1, QMAVariables.MoistureppmW)
+            Chart.SetChannelData(ChartChannels.chCH0_mgm3, -1, QMAVariables.Moisturemgm3)
+            Chart.SetChannelData(ChartChannels.chCH0_WvpPA, -1, QMAVariables.MoisturePA)
+            Chart.SetChannelData(ChartChannels.chCH0_lbsMMscf, -1, QMAVariables.Moisturelbmmscf)
+            Chart.SetChannelData(ChartChannels.chCH0_DP, -1, QMAVariables.DewpointInSetUnit)
+            Chart.SetChannelData(ChartChannels.chCH1_OVENT, -1, QMAVariables.OvenTempInSetUnit)
+            Chart.SetChannelData(ChartChannels.chFLOW, -1, QMAVariables.FlowRate)
+            Chart.SetChannelData(ChartChannels.chCELLPR, -1, QMAVariables.PressureOfCellInSetUnit)
+            Chart.SetChannelData(ChartChannels.chEXTPR, -1, QMAVariables.ExtPressure)
+            Chart.SetChannelData(ChartChannels.chBeatFreq, -1, QMAVariables.BeatFrequency)
+            Chart.SetChannelData(ChartChannels.chDeltaF, -1, QMAVariables.DeltaF)
+            Chart.SetChannelData(ChartChannels.chENCLTEMP, -1, QMAVariables.EnclosureTemperature)
             Chart.AddIndexTimeNow()
         Catch ex As Exception
 
