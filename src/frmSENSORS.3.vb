@@ -17,7 +17,7 @@ Partial Public Class frmSENSORS
     ''' next Apply resends only what is still red.
     ''' </summary>
     Private Function WriteValues() As Boolean
-        Dim dummy As UShort
+        Dim MonthYearReg As UShort
         Dim ok As Boolean 'err flag
         Dim NewVal As UShort 'word written
         Dim daybitsValid As Boolean
@@ -137,19 +137,19 @@ Partial Public Class frmSENSORS
             ' value. For example the third month entry with year value 30 gives 768 + 30 = 798.
             dttimebitsValid = False
             'get the existing register to get the parts we are not modifying
-            dummy = GetRegister(115)
+            MonthYearReg = GetRegister(115)
             NewVal = 0
             If IsRed(comboMONTH) Then 'write moisture generator month
                 dttimebitsValid = True
                 NewVal = CType(NewVal + ((comboMONTH.SelectedIndex + 1) << 8), UInt16)
             Else
-                NewVal = CType(NewVal + (dummy And &HFF00I), UInt16) 'revert to original high value
+                NewVal = CType(NewVal + (MonthYearReg And &HFF00I), UInt16) 'revert to original high value
             End If
             If IsRed(adjYEAR) Then 'write moisture generator year
                 dttimebitsValid = True
                 NewVal = CType(CType(NewVal, Int64) + (CType(adjYEAR.Value, Int64) And &HFFI), UInt16)
             Else
-                NewVal = CType(NewVal + (dummy And &HFFI), UInt16) 'revert to original low value
+                NewVal = CType(NewVal + (MonthYearReg And &HFFI), UInt16) 'revert to original low value
             End If
             'write value to PLC
             If dttimebitsValid Then
@@ -366,7 +366,7 @@ Partial Public Class frmSENSORS
     Private Sub txtSAMPLEPHASETIME_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSAMPLEPHASETIME.TextChanged
         btnAPPLY.Enabled = True
     End Sub
-    Private Sub txtREFPHASETIME_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRFPHASETIME.TextChanged
+    Private Sub txtRFPHASETIME_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRFPHASETIME.TextChanged
         btnAPPLY.Enabled = True
     End Sub
     Private Sub txtSETTLECYCLES_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSETTLECYCLES.TextChanged
@@ -598,12 +598,10 @@ Partial Public Class frmSENSORS
         Dim num As Single
         Dim MIN As Single
         Dim MAX As Single
-        Dim ctrl As TextBox
+        Dim ctrl As TextBox = CType(sender, TextBox)
 
-        Dim strng As String = CType(sender, TextBox).Text
-        ctrl = CType(sender, TextBox)
         'Validate. 
-        If Not IsNumeric(strng) Then
+        If Not IsNumeric(ctrl.Text) Then
             MsgBox("Invalid value entry. Reverting back to old value.",
                    MsgBoxStyle.Exclamation, "Invalid entry")
             ' A non-numeric entry is set black, so WriteValues skips this box.
@@ -611,13 +609,13 @@ Partial Public Class frmSENSORS
         Else
             MIN = 0.0F
             MAX = 10000.0F
-            num = Convert.ToSingle(strng)
+            num = Convert.ToSingle(ctrl.Text)
             If num < MIN Then
                 num = MIN
             ElseIf num > MAX Then
                 num = MAX
             End If
-            CType(sender, TextBox).Text = num.ToString()
+            ctrl.Text = num.ToString()
         End If
     End Sub
     ''' <summary>
@@ -631,12 +629,10 @@ Partial Public Class frmSENSORS
         Dim num As Single
         Dim MIN As Single
         Dim MAX As Single
-        Dim ctrl As TextBox
+        Dim ctrl As TextBox = CType(sender, TextBox)
 
-        Dim strng As String = CType(sender, TextBox).Text
-        ctrl = CType(sender, TextBox)
         'Validate. 
-        If Not IsNumeric(strng) Then
+        If Not IsNumeric(ctrl.Text) Then
             MsgBox("Invalid value entry. Reverting back to old value.",
                    MsgBoxStyle.Exclamation, "Invalid entry")
             ' A non-numeric entry is set black, so WriteValues skips this box.
@@ -644,13 +640,13 @@ Partial Public Class frmSENSORS
         Else
             MIN = -2000.0F
             MAX = 2000.0F
-            num = Convert.ToSingle(strng)
+            num = Convert.ToSingle(ctrl.Text)
             If num < MIN Then
                 num = MIN
             ElseIf num > MAX Then
                 num = MAX
             End If
-            CType(sender, TextBox).Text = num.ToString()
+            ctrl.Text = num.ToString()
         End If
     End Sub
 
