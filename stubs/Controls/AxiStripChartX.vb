@@ -45,7 +45,7 @@ Namespace AxiStripChartXControl
         ''' <summary>Each channel's points as (time in days, value).</summary>
         Public ReadOnly Points As New List(Of List(Of PointF))
         Private ReadOnly Pending(ChannelCount - 1) As Double?
-        Private ReadOnly Visible(ChannelCount - 1) As Boolean
+        Private ReadOnly IsShown(ChannelCount - 1) As Boolean
         Private ReadOnly InLegend(ChannelCount - 1) As Boolean
         Private UpdateDepth As Integer
         Private ManualYMin As Double = 0
@@ -81,7 +81,7 @@ Namespace AxiStripChartXControl
         Public Sub New()
             For i As Integer = 0 To ChannelCount - 1
                 Points.Add(New List(Of PointF))
-                Visible(i) = True
+                IsShown(i) = True
                 InLegend(i) = True
             Next
             DoubleBuffered = True
@@ -105,7 +105,7 @@ Namespace AxiStripChartXControl
         End Property
 
         Public Function ChannelVisible(ByVal Channel As Integer) As Boolean
-            Return Visible(Channel)
+            Return IsShown(Channel)
         End Function
 
         Public Function ChannelVisibleInLegend(ByVal Channel As Integer) As Boolean
@@ -136,7 +136,7 @@ Namespace AxiStripChartXControl
         End Sub
 
         Public Sub SetChannelVisible(ByVal Channel As Integer, ByVal Show As Boolean)
-            Visible(Channel) = Show
+            IsShown(Channel) = Show
             If UpdateDepth = 0 Then Invalidate()
         End Sub
 
@@ -181,7 +181,7 @@ Namespace AxiStripChartXControl
             If Not AutoScaleEnabled Then Return {ManualYMin, ManualYMax}
             Dim lo As Double = Double.MaxValue, hi As Double = Double.MinValue
             For i As Integer = 0 To ChannelCount - 1
-                If Visible(i) Then
+                If IsShown(i) Then
                     For Each p As PointF In Points(i)
                         lo = Math.Min(lo, p.Y) : hi = Math.Max(hi, p.Y)
                     Next
@@ -208,7 +208,7 @@ Namespace AxiStripChartXControl
             Dim xSpan As Double = If(XAxisMax > XAxisMin, XAxisMax - XAxisMin, 1 / 144)
             Dim legendY As Integer = plot.Top
             For i As Integer = 0 To ChannelCount - 1
-                If Visible(i) Then
+                If IsShown(i) Then
                     Dim line As New List(Of PointF)
                     For Each p As PointF In Points(i)
                         Dim x As Double = plot.Right - (latest - p.X) / xSpan * plot.Width
@@ -219,7 +219,7 @@ Namespace AxiStripChartXControl
                         If line.Count > 1 Then g.DrawLines(pen, line.ToArray())
                     End Using
                 End If
-                If Visible(i) AndAlso InLegend(i) Then
+                If IsShown(i) AndAlso InLegend(i) Then
                     Using brush As New SolidBrush(Colours(i))
                         g.DrawString("Channel " & i, Font, brush, plot.Right + 8, legendY)
                     End Using
