@@ -1,4 +1,4 @@
-''' <summary>The serial jobs, through classmodBUS, over a socat pty pair with the stand-in on the far end.</summary>
+''' <summary>Connecting, polling and writing over serial, through classmodBUS, over a socat pty pair with the stand-in on the far end.</summary>
 <Collection("App")>
 Public Class SerialTests
 

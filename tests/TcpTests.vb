@@ -1,4 +1,4 @@
-''' <summary>The jobs that run through classmodBUSTCP, against the instrument's stand-in over TCP.</summary>
+''' <summary>Connecting, polling and writing through classmodBUSTCP, against the instrument's stand-in over TCP.</summary>
 <Collection("App")>
 Public Class TcpTests
 
